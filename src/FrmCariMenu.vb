@@ -14,6 +14,10 @@ Partial Public Class FrmCariMenu
     Dim Baglan As New SqlClient.SqlConnection(Command.Connection.ConnectionString)
     Public Msg As New Obredex.Editors.Messages(ApplicationName)
 
+    Private Sub FrmCariMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BaslikGetir()
+    End Sub
+
     Private Sub txtcarkod_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtCarKod1.ButtonClick
         Try
 

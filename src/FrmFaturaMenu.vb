@@ -6,8 +6,8 @@ Public Class FrmFaturaMenu
     ''' This one connection is shared by every handler on the form, which is why each handler closes
     ''' it before opening.
     ''' </summary>
-    Dim Baglan As New SqlConnection(Islemler.Command.Connection.ConnectionString)
-    Public Msg As New Messages(Islemler.ApplicationName)
+    Dim Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    Public Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
 
     Private Sub BtnKapat_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnKapat.ItemClick
         Try
@@ -165,7 +165,7 @@ WHERE
                     ' The lookup fills a field only when a row matches. With no match the typed
                     ' code and the title are left as they are. Only the first matching row is
                     ' read.
-                    sqlCmd.CommandText = "Select FATFISCARKOD, FATFISCARUNVAN FROM " & Islemler.SirketName & "..FATFIS WITH(NOLOCK) WHERE FATFISCARKOD=@PCARKOD"
+                    sqlCmd.CommandText = "Select FATFISCARKOD, FATFISCARUNVAN FROM " & ObredexCommon.Islemler.SirketName & "..FATFIS WITH(NOLOCK) WHERE FATFISCARKOD=@PCARKOD"
                     sqlCmd.Parameters.AddWithValue("@PCARKOD", txtFatCarKod1.Text)
                     Dim DtRead As SqlDataReader = sqlCmd.ExecuteReader()
                     If DtRead.Read Then
@@ -194,7 +194,7 @@ WHERE
                     Baglan.Open()
                     Dim sqlCmd As New SqlCommand
                     sqlCmd.Connection = Baglan
-                    sqlCmd.CommandText = "SELECT FATFISCARKOD,FATFISCARUNVAN FROM " & Islemler.SirketName & "..FATFIS WITH(NOLOCK) WHERE FATFISCARKOD=@PCARKOD"
+                    sqlCmd.CommandText = "SELECT FATFISCARKOD,FATFISCARUNVAN FROM " & ObredexCommon.Islemler.SirketName & "..FATFIS WITH(NOLOCK) WHERE FATFISCARKOD=@PCARKOD"
                     sqlCmd.Parameters.AddWithValue("@PCARKOD", txtFatCarKod2.Text)
                     Dim dtRead As SqlDataReader = sqlCmd.ExecuteReader
                     If dtRead.Read Then

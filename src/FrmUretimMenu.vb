@@ -13,7 +13,7 @@ Public Class FrmUretimMenu
     ''' One connection per form, built from the saved setting and reused by every listing.
     ''' </summary>
     Public Baglan As New SqlClient.SqlConnection(My.Settings.baglan)
-    Public Msg As New Messages(Islemler.ApplicationName)
+    Public Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
 
 
     Private Sub txturtrecozkod1_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOzKod1.ButtonClick, txtOzKod12.ButtonClick

@@ -15,15 +15,15 @@ Public Class FrmUrunBakiyeSifirlama
     ''' One connection is shared by every handler, so each handler closes it if it is open and then
     ''' reopens it before use.
     ''' </summary>
-    Public Baglan As New SqlConnection(Islemler.Command.Connection.ConnectionString)
-    Public Msg As New Editors.Messages(Islemler.ApplicationName)
+    Public Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    Public Msg As New Editors.Messages(ObredexCommon.Islemler.ApplicationName)
 
     ''' <summary>
     ''' Puts the stock module's custom-code titles on both criteria groups and on the grid column
     ''' captions.
     ''' </summary>
     Sub BaslikGetir()
-        Dim Baslik As New Data.Eta.Titles(Islemler.Command, Moduller.Stok)
+        Dim Baslik As New Data.Eta.Titles(ObredexCommon.Islemler.Command, Moduller.Stok)
         Dim Result As Data.Eta.Titles.IResult
         Result = Baslik.Islem(Data.Eta.Titles.Type.GetTitles)
 
@@ -45,8 +45,9 @@ Public Class FrmUrunBakiyeSifirlama
     End Sub
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
+            BaslikGetir()
             ' Restores and saves the grid layout for the current user, keyed by this form's name.
-            Dim Temp = New Editors.SaveRestore(Islemler.LayoutPath, Islemler.KulKod)
+            Dim Temp = New Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
             Temp.EventObject(Me.GridView1, Me.Name)
         Catch ex As Exception
             Msg.Hata(ex)
@@ -88,7 +89,7 @@ Public Class FrmUrunBakiyeSifirlama
                     Komut.Connection = Baglan
                     ' This is an exact-code match. When it finds nothing, the typed text and the
                     ' name box are left as they are.
-                    Komut.CommandText = "SELECT STKKOD,STKCINSI FROM " & Islemler.SirketName & "..STKKART WITH(NOLOCK) WHERE STKKOD=@STKKOD"
+                    Komut.CommandText = "SELECT STKKOD,STKCINSI FROM " & ObredexCommon.Islemler.SirketName & "..STKKART WITH(NOLOCK) WHERE STKKOD=@STKKOD"
                     Komut.Parameters.AddWithValue("@STKKOD", txtStkKod.Text)
 
                     Dim oku = Komut.ExecuteReader

@@ -1,0 +1,127 @@
+Imports System.Reflection
+
+''' <summary>
+''' Runs each test class's public methods on this one UI thread, in the order they are written,
+''' and ends with a "N passed, N failed" line. Dialogs are answered through Yanitla; a dialog that
+''' nobody answers is closed after a few seconds so no test hangs.
+''' </summary>
+Module Calistirici
+    Dim Acilis As New Dictionary(Of Form, Date)
+    Public YanitHatasi As Exception
+
+    <STAThread>
+    Function Main(args As String()) As Integer
+        TorvaBex.Baslat.Baglan()
+        Dim Bekci As New Timer With {.Interval = 500}
+        AddHandler Bekci.Tick, AddressOf Kapatici
+        Bekci.Start()
+        Dim Gecen = 0, Kalan = 0
+        For Each Sinif In GetType(Calistirici).Assembly.GetTypes().Where(Function(t) t.Name.EndsWith("Testleri")).OrderBy(Function(t) t.Name)
+            For Each Yontem In Sinif.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).OrderBy(Function(m) m.MetadataToken)
+                Dim Ad = Sinif.Name & "." & Yontem.Name
+                If args.Length > 0 AndAlso Not args.Any(Function(a) Ad.Contains(a)) Then Continue For
+                Try
+                    YanitHatasi = Nothing
+                    Yontem.Invoke(Activator.CreateInstance(Sinif), Nothing)
+                    If YanitHatasi IsNot Nothing Then Throw New TargetInvocationException(YanitHatasi)
+                    Gecen += 1
+                    Console.WriteLine("PASS " & Ad)
+                Catch ex As TargetInvocationException
+                    Kalan += 1
+                    Console.WriteLine("FAIL " & Ad & ": " & ex.InnerException.ToString)
+                End Try
+                Temizle()
+            Next
+        Next
+        Console.WriteLine(Gecen & " passed, " & Kalan & " failed")
+        Return If(Kalan = 0, 0, 1)
+    End Function
+
+    Sub Temizle()
+        For Each F In Application.OpenForms.Cast(Of Form).ToList
+            F.Close()
+            F.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    Sub Kapatici(sender As Object, e As EventArgs)
+        For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+            If Not Acilis.ContainsKey(F) Then Acilis(F) = Now
+            If (Now - Acilis(F)).TotalSeconds > 5 Then
+                Console.WriteLine("  yanıtsız pencere kapatıldı: " & F.Text)
+                F.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Answers the next dialog of type T once it shows.</summary>
+    Public Sub Yanitla(Of T As Form)(Islem As Action(Of T))
+        Dim Zaman As New Timer With {.Interval = 50}
+        AddHandler Zaman.Tick, Sub()
+                                   Dim F = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                   If F Is Nothing Then Exit Sub
+                                   Zaman.Stop()
+                                   Zaman.Dispose()
+                                   F.BeginInvoke(New Action(Sub()
+                                                                Try
+                                                                    Islem(F)
+                                                                Catch ex As Exception
+                                                                    YanitHatasi = ex
+                                                                End Try
+                                                            End Sub))
+                               End Sub
+        Zaman.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box and returns nothing; its text lands in Mesaj.</summary>
+    Public Mesaj As String
+    Public Sub MesajiYanitla(Optional Tamam As Boolean = True)
+        Mesaj = Nothing
+        Yanitla(Of ObredexCommon.Obredex.Editors.FrmMesaj)(Sub(f)
+                                                              Mesaj = f.lblMesaj.Text
+                                                              If Tamam Then f.btnTamam.PerformClick() Else f.btnIptal.PerformClick()
+                                                          End Sub)
+    End Sub
+
+    Public Function Ac(Of T As Form)(F As T) As T
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Public Sub Bekle(Kosul As Func(Of Boolean), Optional Saniye As Integer = 20)
+        Dim Son = Now.AddSeconds(Saniye)
+        Do Until Kosul()
+            If Now > Son Then Throw New Exception("beklenen durum gelmedi")
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ''' <summary>Reads the database as the SQL Server stand-in holds it now.</summary>
+    Public Function Sorgula(Sql As String) As DataTable
+        Dim Dt As New DataTable
+        Using Da As New SqlClient.SqlDataAdapter(Sql, ObredexCommon.Islemler.Command.Connection.ConnectionString)
+            Da.Fill(Dt)
+        End Using
+        Return Dt
+    End Function
+
+    Public Sub Esit(Beklenen As Object, Gercek As Object, Optional Neden As String = "")
+        If Not Object.Equals(Beklenen, Gercek) Then Throw New Exception(Neden & " beklenen <" & If(Beklenen, "Nothing").ToString & "> gelen <" & If(Gercek, "Nothing").ToString & ">")
+    End Sub
+
+    Public Sub Dogru(Kosul As Boolean, Optional Neden As String = "")
+        If Not Kosul Then Throw New Exception("doğru değil: " & Neden)
+    End Sub
+End Module
+
+''' <summary>Key presses as WinForms hands them to a control and to the form's shortcuts.</summary>
+Module Klavye
+    Public Sub Tus(Ctl As Control, Tus As Keys)
+        Ctl.Focus()
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(Tus)})
+        Application.DoEvents()
+    End Sub
+End Module
