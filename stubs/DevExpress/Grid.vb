@@ -330,7 +330,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim dugme = TryCast(k.ColumnEdit, RepositoryItemButtonEdit)
                 If dugme IsNot Nothing Then
                     dc = New DataGridViewButtonColumn With {.UseColumnTextForButtonValue = True, .Text = If(dugme.Buttons.Count > 0, dugme.Buttons(0).Yazi, "...")}
-                ElseIf Gorunum IsNot Nothing AndAlso Gorunum.Table.Columns.Contains(k.FieldName) AndAlso Gorunum.Table.Columns(k.FieldName).DataType Is GetType(Boolean) Then
+                ElseIf Gorunum IsNot Nothing AndAlso Gorunum.Table.Columns.Contains(If(k.FieldName, "")) AndAlso Gorunum.Table.Columns(k.FieldName).DataType Is GetType(Boolean) Then
                     dc = New DataGridViewCheckBoxColumn With {.DataPropertyName = k.FieldName}
                 Else
                     dc = New DataGridViewTextBoxColumn With {.DataPropertyName = k.FieldName}

@@ -12,6 +12,13 @@ Namespace DevExpress.XtraTab
         Private gorunur As Boolean = True
         Public ReadOnly Property ImageOptions As New ImageOptions
 
+        ''' <summary>The owning tab control, also while the page is hidden.</summary>
+        Public ReadOnly Property TabControl As XtraTabControl
+            Get
+                Return Sahip
+            End Get
+        End Property
+
         Public Property PageVisible As Boolean
             Get
                 Return gorunur

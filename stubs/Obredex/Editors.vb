@@ -68,9 +68,13 @@ Namespace ObredexCommon.Obredex.Editors
         Public Sub EventObject(view As DevExpress.XtraGrid.Views.Grid.GridView, name As String)
             Dim dosya = IO.Path.Combine(Klasor, name & ".xml")
             If IO.File.Exists(dosya) Then view.RestoreLayoutFromXml(dosya)
-            Dim frm = view.GridControl.FindForm()
+            ' A grid on a hidden tab page has no parent, so the walk goes on through the page's tab control.
+            Dim frm As Control = view.GridControl
+            Do While frm IsNot Nothing AndAlso Not TypeOf frm Is Form
+                frm = If(frm.Parent, TryCast(frm, DevExpress.XtraTab.XtraTabPage)?.TabControl)
+            Loop
             If frm Is Nothing Then Return
-            AddHandler frm.FormClosing, Sub()
+            AddHandler CType(frm, Form).FormClosing, Sub()
                                             Try
                                                 IO.Directory.CreateDirectory(Klasor)
                                                 view.SaveLayoutToXml(dosya)

@@ -49,17 +49,17 @@ Module Calistirici
         For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
             If Not Acilis.ContainsKey(F) Then Acilis(F) = Now
             If (Now - Acilis(F)).TotalSeconds > 5 Then
-                Console.WriteLine("  yanıtsız pencere kapatıldı: " & F.Text)
+                Console.WriteLine("  yanıtsız pencere kapatıldı: " & F.Text & " / " & ObredexCommon.Obredex.Editors.Messages.SonMesaj)
                 F.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
 
     ''' <summary>Answers the next dialog of type T once it shows.</summary>
-    Public Sub Yanitla(Of T As Form)(Islem As Action(Of T))
+    Public Sub Yanitla(Of T As Form)(Islem As Action(Of T), Optional Uyan As Func(Of T, Boolean) = Nothing)
         Dim Zaman As New Timer With {.Interval = 50}
         AddHandler Zaman.Tick, Sub()
-                                   Dim F = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                   Dim F = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso (Uyan Is Nothing OrElse Uyan(x)))
                                    If F Is Nothing Then Exit Sub
                                    Zaman.Stop()
                                    Zaman.Dispose()
@@ -82,6 +82,21 @@ Module Calistirici
                                                               Mesaj = f.lblMesaj.Text
                                                               If Tamam Then f.btnTamam.PerformClick() Else f.btnIptal.PerformClick()
                                                           End Sub)
+    End Sub
+
+    ''' <summary>Answers the next message boxes in turn (True: OK); their texts land in Mesajlar.</summary>
+    Public Mesajlar As New List(Of String)
+    Public Sub MesajlariYanitla(ParamArray Cevaplar As Boolean())
+        Mesajlar.Clear()
+        Dim Sira = 0
+        Dim Sonraki As Action = Nothing
+        Sonraki = Sub() Yanitla(Of ObredexCommon.Obredex.Editors.FrmMesaj)(Sub(f)
+                                                                              Mesajlar.Add(f.lblMesaj.Text)
+                                                                              Sira += 1
+                                                                              If Sira < Cevaplar.Length Then Sonraki()
+                                                                              If Cevaplar(Sira - 1) Then f.btnTamam.PerformClick() Else f.btnIptal.PerformClick()
+                                                                          End Sub)
+        Sonraki()
     End Sub
 
     Public Function Ac(Of T As Form)(F As T) As T

@@ -151,4 +151,10 @@ Public Class CariTestleri
         Dogru(Not F.txtCarBorcBakiye.Checked)
         Dogru(Not F.TabPageListe.PageVisible And Not F.BtnDisaVer.Enabled And Not F.BtnYazdir.Enabled)
     End Sub
+
+    Public Sub C10_Esc_Kapatir()
+        Dim F = Ac(New FrmCariMenu)
+        Tus(F, Keys.Escape)
+        Dogru(F.IsDisposed Or Not F.Visible)
+    End Sub
 End Class

@@ -1,6 +1,79 @@
 ''' <summary>Fatura etiket (FrmFaturaMenu): F1-F4.</summary>
 Public Class FaturaTestleri
 
+    Public Sub F1_Enter_CtrlArti_VeHesapListesi()
+        Dim F = Ac(New FrmFaturaMenu)
+        F.txtFatCarKod1.Text = "C004"
+        Tus(F.txtFatCarKod1, Keys.Enter)
+        Esit("Deniz Tekstil", F.txtCarUnvan1.Text)
+        F.txtFatTar1.EditValue = New Date(2026, 2, 1)
+        F.txtFatNo1.Text = "F0004"
+        Tus(F.txtFatCarKod1, Keys.Control Or Keys.Add)
+        Esit("C004", F.txtFatCarKod2.Text)
+        Esit("Deniz Tekstil", F.txtCarUnvan2.Text)
+        Esit(F.txtFatTar1.Text, F.txtFatTar2.Text)
+        Esit("F0004", F.txtFatNo2.Text)
+        Yanitla(Of ObredexCariForms.FrmListCarKart)(Sub(L)
+                                                       L.Liste.CurrentCell = L.Liste.Rows(0).Cells(0)
+                                                       L.btnTamam.PerformClick()
+                                                   End Sub)
+        F.txtFatCarKod2.Text = "Bere"
+        F.txtFatCarKod2.PerformClick(F.txtFatCarKod2.Properties.Buttons(0))
+        Esit("C002", F.txtFatCarKod2.Text)
+        Esit("Bereket Market", F.txtCarUnvan2.Text)
+    End Sub
+
+    Private Function Numaralar(F As FrmFaturaMenu) As String
+        Dim V = F.GridViewFaturaEtiket
+        Return String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, "FATFISEVRAKNO1").ToString))
+    End Function
+
+    Public Sub F3_Listele_TarihVeNumaraAraliklari()
+        Dim F = Ac(New FrmFaturaMenu)
+        F.txtCarUnvan1.Text = "A"
+        F.txtCarUnvan2.Text = "Z"
+        F.txtFatCarKod1.Text = "C001"
+        F.txtFatCarKod2.Text = "C005"
+        F.CheckEdit1.Checked = False
+        F.txtFatTar1.EditValue = New Date(2026, 2, 1)
+        F.txtFatTar2.EditValue = Nothing
+        F.BtnListele.PerformClick()
+        Esit("F0003,F0004,F0005,F0006", Numaralar(F))
+        Dogru(F.TabPageList.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
+        F.txtFatTar1.EditValue = Nothing
+        F.txtFatTar2.EditValue = New Date(2026, 2, 14)
+        F.BtnListele.PerformClick()
+        Esit("F0001,F0002,F0003", Numaralar(F), "gün başına kadar")
+        F.txtFatTar2.EditValue = Nothing
+        F.CheckEdit1.Checked = True
+        F.txtFatNo1.Text = "F0002"
+        F.txtFatNo2.Text = "F0003"
+        F.BtnListele.PerformClick()
+        Esit("F0002,F0003", Numaralar(F))
+    End Sub
+
+    Public Sub F4_KriterTemizle_TarihleriBugüneAlir()
+        Dim F = Ac(New FrmFaturaMenu)
+        F.txtCarUnvan1.Text = "A"
+        F.txtFatCarKod2.Text = "C005"
+        F.txtFatNo1.Text = "F1"
+        F.txtFatTar1.EditValue = Nothing
+        F.BtnKriterTemizle.PerformClick()
+        Esit("", F.txtCarUnvan1.Text & F.txtFatCarKod2.Text & F.txtFatNo1.Text)
+        Esit(Today, CDate(F.txtFatTar1.EditValue).Date)
+        Esit(Today, CDate(F.txtFatTar2.EditValue).Date)
+        F.txtCarUnvan1.Text = "Akın"
+        Dim Bilgi As String = Nothing
+        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
+                                                     Bilgi = D.lblBilgi.Text
+                                                     D.btnKapat.PerformClick()
+                                                 End Sub)
+        F.BtnYazdir.PerformClick()
+        Dogru(Bilgi.Contains("FaturaEtiket") And Bilgi.Contains("Akın"), Bilgi)
+        Tus(F, Keys.Escape)
+        Dogru(F.IsDisposed Or Not F.Visible, "Esc kapatır")
+    End Sub
+
     Public Sub F2_FaturaNoKutusu_NumaralariAcarKapatir()
         Dim F = Ac(New FrmFaturaMenu)
         F.CheckEdit1.Checked = False

@@ -1,6 +1,48 @@
 ''' <summary>Üretim etiket (FrmUretimMenu): U1-U5.</summary>
 Public Class UretimTestleri
 
+    Private Function Liste(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit) As String
+        Dim Satirlar As String = Nothing
+        Yanitla(Of T)(Sub(F)
+                          Dim L As Object = F
+                          Satirlar = String.Join(",", CType(L.Liste.Rows, DataGridViewRowCollection).Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+                          L.btnIptal.PerformClick()
+                      End Sub)
+        Kutu.PerformClick(Kutu.Properties.Buttons(0))
+        Return Satirlar
+    End Function
+
+    Public Sub U1_Listeler_Acilir()
+        Dim F = Ac(New FrmUretimMenu)
+        Esit("HAT1,HAT2", Liste(Of ObredexForms.FrmListOzkod)(F.txtOzKod12))
+        Esit("P2601,P2602,P2603", Liste(Of ObredexStokForms.FrmListParti)(F.txturtparti2))
+        Esit("REC001,REC002,REC003,REC004", Liste(Of ObredexUretimForms.FrmUretimEmirList)(F.txtUrtRecKod))
+    End Sub
+
+    Public Sub U4_Listele_AraliktakiReceteler()
+        Dim F = Ac(New FrmUretimMenu)
+        F.txtUrtTar1.EditValue = New Date(2026, 1, 1)
+        F.txtUrtTar2.EditValue = New Date(2026, 2, 20, 18, 0, 0)
+        F.txtUrtRecKod.Text = "REC001"
+        F.txtUrtRecKod2.Text = "REC004"
+        F.txtUrtRecAciklama.Text = "A"
+        F.txtUrtRecAciklama2.Text = "Z"
+        For Each K In {F.txtOzKod1, F.txtOzKod2, F.txtOzKod3, F.txtOzKod4}
+            K.Text = "A"
+        Next
+        For Each K In {F.txtOzKod12, F.txtOzKod22, F.txtOzKod32, F.txtOzKod42}
+            K.Text = "Z"
+        Next
+        F.txtOzKod5.Text = "P1"
+        F.BtnListele.PerformClick()
+        Dim V = F.GridViewUrtEtiket
+        Esit("REC001", String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, "URTRECKOD").ToString)), "14:30 kaydı gün sınırının dışında")
+        Dogru(F.TabPageListe.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
+        F.txtUrtTar2.EditValue = New Date(2026, 2, 21)
+        F.BtnListele.PerformClick()
+        Esit(2, V.DataRowCount)
+    End Sub
+
     Public Sub U2_CtrlArti_CiftleriKopyalar()
         Dim F = Ac(New FrmUretimMenu)
         F.txtOzKod1.Text = " A1 "
@@ -68,5 +110,15 @@ Public Class UretimTestleri
         Esit("1", F.txtUrtEtiketAdet.Text)
         Dogru(Not F.TabPageListe.PageVisible)
         Dogru(Not F.BtnDisaVer.Enabled And Not F.BtnYazdir.Enabled)
+        F.txtUrtRecAciklama.Text = "Kek"
+        Dim Bilgi As String = Nothing
+        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
+                                                     Bilgi = D.lblBilgi.Text
+                                                     D.btnKapat.PerformClick()
+                                                 End Sub)
+        F.BtnYazdir.PerformClick()
+        Dogru(Bilgi.Contains("EtiketUretim") And Bilgi.Contains("Kek"), Bilgi)
+        F.BtnKapat.PerformClick()
+        Dogru(F.IsDisposed Or Not F.Visible, "Kapat kapatır")
     End Sub
 End Class
