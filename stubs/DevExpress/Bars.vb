@@ -100,6 +100,7 @@ Namespace DevExpress.XtraBars
                 d.Image = If(ImageOptions.Image, ImageOptions.LargeImage)
                 d.Enabled = etkin
                 d.Available = gorunurluk <> BarItemVisibility.Never
+                d.Owner?.PerformLayout()
             Next
         End Sub
 
