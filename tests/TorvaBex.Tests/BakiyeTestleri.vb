@@ -19,20 +19,6 @@ Public Class BakiyeTestleri
         Esit(321, F.STKCINSI.Width)
     End Sub
 
-    Private Function Sec(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit, Deger As String) As List(Of String)
-        Dim Kodlar As New List(Of String)
-        Yanitla(Of T)(Sub(F)
-                          Dim L As Object = F
-                          For Each Satir As DataGridViewRow In L.Liste.Rows
-                              Kodlar.Add(Satir.Cells(0).Value.ToString)
-                              If Satir.Cells(0).Value.ToString = Deger Then L.Liste.CurrentCell = Satir.Cells(0)
-                          Next
-                          L.btnTamam.PerformClick()
-                      End Sub)
-        Kutu.PerformClick(Kutu.Properties.Buttons(0))
-        Return Kodlar
-    End Function
-
     Public Sub B3_Enter_CtrlArti_VeListeler()
         Dim F = Ac(New FrmUrunBakiyeSifirlama)
         F.txtStkKod.Text = "S002"

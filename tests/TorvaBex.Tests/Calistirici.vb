@@ -99,6 +99,32 @@ Module Calistirici
         Sonraki()
     End Sub
 
+    ''' <summary>Picks Deger in the list a box's ellipsis opens; returns the listed codes.</summary>
+    Public Function Sec(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit, Deger As String) As List(Of String)
+        Dim Kodlar As New List(Of String)
+        Yanitla(Of T)(Sub(F)
+                          Dim L As Object = F
+                          For Each Satir As DataGridViewRow In L.Liste.Rows
+                              Kodlar.Add(Satir.Cells(0).Value.ToString)
+                              If Satir.Cells(0).Value.ToString = Deger Then L.Liste.CurrentCell = Satir.Cells(0)
+                          Next
+                          L.btnTamam.PerformClick()
+                      End Sub)
+        Kutu.PerformClick(Kutu.Properties.Buttons(0))
+        Return Kodlar
+    End Function
+
+    ''' <summary>Presses a Yazdır button; returns what the label dialog was handed.</summary>
+    Public Function YazdirBilgisi(Dugme As DevExpress.XtraBars.BarItem) As String
+        Dim Bilgi As String = Nothing
+        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
+                                                     Bilgi = D.lblBilgi.Text
+                                                     D.btnKapat.PerformClick()
+                                                 End Sub)
+        Dugme.PerformClick()
+        Return Bilgi
+    End Function
+
     Public Function Ac(Of T As Form)(F As T) As T
         F.Show()
         Application.DoEvents()

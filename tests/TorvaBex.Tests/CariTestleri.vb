@@ -35,20 +35,6 @@ Public Class CariTestleri
         Esit("Ege Kimya", F.txtCarUnvan2.Text)
     End Sub
 
-    Private Function Sec(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit, Deger As String) As List(Of String)
-        Dim Kodlar As New List(Of String)
-        Yanitla(Of T)(Sub(F)
-                          Dim L As Object = F
-                          For Each Satir As DataGridViewRow In L.Liste.Rows
-                              Kodlar.Add(Satir.Cells(0).Value.ToString)
-                              If Satir.Cells(0).Value.ToString = Deger Then L.Liste.CurrentCell = Satir.Cells(0)
-                          Next
-                          L.btnTamam.PerformClick()
-                      End Sub)
-        Kutu.PerformClick(Kutu.Properties.Buttons(0))
-        Return Kodlar
-    End Function
-
     Public Sub C4_OzelKodListeleri_SecileniDoldurur()
         Dim F = Ac(New FrmCariMenu)
         Dim Kodlar = Sec(Of ObredexForms.FrmListOzkod)(F.txtCarOzKod32, "B")
@@ -105,12 +91,7 @@ Public Class CariTestleri
 
     Public Sub C9_Yazdir_EtiketEkraninaKodlariVerir()
         Dim F = Listele(True, False, False)
-        Dim Bilgi As String = Nothing
-        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
-                                                     Bilgi = D.lblBilgi.Text
-                                                     D.btnKapat.PerformClick()
-                                                 End Sub)
-        F.BtnYazdir.PerformClick()
+        Dim Bilgi = YazdirBilgisi(F.BtnYazdir)
         Dogru(Bilgi.Contains("EtiketCari") And Bilgi.Contains("C001") And Bilgi.Contains("C006") And Bilgi.Contains("3"), Bilgi)
     End Sub
 

@@ -63,12 +63,7 @@ Public Class FaturaTestleri
         Esit(Today, CDate(F.txtFatTar1.EditValue).Date)
         Esit(Today, CDate(F.txtFatTar2.EditValue).Date)
         F.txtCarUnvan1.Text = "Akın"
-        Dim Bilgi As String = Nothing
-        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
-                                                     Bilgi = D.lblBilgi.Text
-                                                     D.btnKapat.PerformClick()
-                                                 End Sub)
-        F.BtnYazdir.PerformClick()
+        Dim Bilgi = YazdirBilgisi(F.BtnYazdir)
         Dogru(Bilgi.Contains("FaturaEtiket") And Bilgi.Contains("Akın"), Bilgi)
         Tus(F, Keys.Escape)
         Dogru(F.IsDisposed Or Not F.Visible, "Esc kapatır")

@@ -111,12 +111,7 @@ Public Class UretimTestleri
         Dogru(Not F.TabPageListe.PageVisible)
         Dogru(Not F.BtnDisaVer.Enabled And Not F.BtnYazdir.Enabled)
         F.txtUrtRecAciklama.Text = "Kek"
-        Dim Bilgi As String = Nothing
-        Yanitla(Of ObredexForms.FrmListDizaynTip)(Sub(D)
-                                                     Bilgi = D.lblBilgi.Text
-                                                     D.btnKapat.PerformClick()
-                                                 End Sub)
-        F.BtnYazdir.PerformClick()
+        Dim Bilgi = YazdirBilgisi(F.BtnYazdir)
         Dogru(Bilgi.Contains("EtiketUretim") And Bilgi.Contains("Kek"), Bilgi)
         F.BtnKapat.PerformClick()
         Dogru(F.IsDisposed Or Not F.Visible, "Kapat kapatır")
