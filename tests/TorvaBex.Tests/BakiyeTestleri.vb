@@ -61,6 +61,28 @@ Public Class BakiyeTestleri
         Esit(0, F.GridView1.SelectedRowsCount)
     End Sub
 
+    Public Sub B6_Baslat_HatadaHepsiniGeriAlir()
+        Dim F = Ac(New FrmUrunBakiyeSifirlama)
+        F.BtnListele.PerformClick()
+        F.btnTumSec.PerformClick()
+        ' While the question is open the line table goes away, so the slip's lines fail to post.
+        Yanitla(Of ObredexCommon.Obredex.Editors.FrmMesaj)(Sub(S)
+                                                              Sorgula("ALTER TABLE STKHAR RENAME TO STKHAR_YOK")
+                                                              MesajiYanitla()
+                                                              S.btnTamam.PerformClick()
+                                                          End Sub)
+        Try
+            F.BtnBaslat.PerformClick()
+        Finally
+            Sorgula("ALTER TABLE STKHAR_YOK RENAME TO STKHAR")
+        End Try
+        Dogru(Mesaj.Contains("STKHAR"), Mesaj)
+        Esit(4, Sorgula("SELECT * FROM STKFIS").Rows.Count, "fiş geri alınır")
+        Esit(8, CInt(Sorgula("SELECT HARREFDEGER FROM HARREFNO").Rows(0)(0)), "sayaç geri gelir")
+        Esit(1, Sorgula("SELECT * FROM LOCKTABLE").Rows.Count)
+        Esit(40, CInt(Sorgula("SELECT STKBAKIYE FROM STKKART WHERE STKKOD='S001'").Rows(0)(0)))
+    End Sub
+
     Public Sub B6_Baslat_SeciliBakiyeleriSifirlar()
         Dim F = Ac(New FrmUrunBakiyeSifirlama)
         F.BtnListele.PerformClick()
