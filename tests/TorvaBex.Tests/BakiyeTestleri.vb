@@ -38,18 +38,14 @@ Public Class BakiyeTestleri
         Esit("D02", F.txtDepoKod.Text)
     End Sub
 
-    Private Function Kodlar(F As FrmUrunBakiyeSifirlama) As String
-        Return String.Join(",", Enumerable.Range(0, F.GridView1.DataRowCount).Select(Function(i) F.GridView1.GetRowCellValue(i, "STKKOD").ToString))
-    End Function
-
     Public Sub B4_Listele_SifirOlmayanBakiyeler()
         Dim F = Ac(New FrmUrunBakiyeSifirlama)
         F.BtnListele.PerformClick()
-        Esit("S001,S002,S004,S005", Kodlar(F))
+        Esit("S001,S002,S004,S005", Degerler(F.GridView1, "STKKOD"))
         Dogru(F.TabPageListe.PageVisible And F.BtnBaslat.Visibility = DevExpress.XtraBars.BarItemVisibility.Always)
         F.txtStkKod.Text = "S004"
         F.BtnListele.PerformClick()
-        Esit("S004,S005", Kodlar(F), "boş üst sınır açık")
+        Esit("S004,S005", Degerler(F.GridView1, "STKKOD"), "boş üst sınır açık")
     End Sub
 
     Public Sub B5_TumunuSec_TumunuKaldir()

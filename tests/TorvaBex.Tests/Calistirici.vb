@@ -74,15 +74,16 @@ Module Calistirici
         Zaman.Start()
     End Sub
 
-    ''' <summary>Answers the next message box and returns nothing; its text lands in Mesaj.</summary>
-    Public Mesaj As String
+    ''' <summary>Answers the next message box; its text is then Mesaj.</summary>
     Public Sub MesajiYanitla(Optional Tamam As Boolean = True)
-        Mesaj = Nothing
-        Yanitla(Of ObredexCommon.Obredex.Editors.FrmMesaj)(Sub(f)
-                                                              Mesaj = f.lblMesaj.Text
-                                                              If Tamam Then f.btnTamam.PerformClick() Else f.btnIptal.PerformClick()
-                                                          End Sub)
+        MesajlariYanitla(Tamam)
     End Sub
+
+    Public ReadOnly Property Mesaj As String
+        Get
+            Return Mesajlar.LastOrDefault
+        End Get
+    End Property
 
     ''' <summary>Answers the next message boxes in turn (True: OK); their texts land in Mesajlar.</summary>
     Public Mesajlar As New List(Of String)
@@ -99,7 +100,7 @@ Module Calistirici
         Sonraki()
     End Sub
 
-    ''' <summary>Picks Deger in the list a box's ellipsis opens; returns the listed codes.</summary>
+    ''' <summary>Picks Deger (Nothing: cancels) in the list a box's ellipsis opens; returns the listed codes.</summary>
     Public Function Sec(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit, Deger As String) As List(Of String)
         Dim Kodlar As New List(Of String)
         Yanitla(Of T)(Sub(F)
@@ -108,10 +109,15 @@ Module Calistirici
                               Kodlar.Add(Satir.Cells(0).Value.ToString)
                               If Satir.Cells(0).Value.ToString = Deger Then L.Liste.CurrentCell = Satir.Cells(0)
                           Next
-                          L.btnTamam.PerformClick()
+                          If Deger Is Nothing Then L.btnIptal.PerformClick() Else L.btnTamam.PerformClick()
                       End Sub)
         Kutu.PerformClick(Kutu.Properties.Buttons(0))
         Return Kodlar
+    End Function
+
+    ''' <summary>The listed values of one field, in the grid's order, joined with commas.</summary>
+    Public Function Degerler(V As DevExpress.XtraGrid.Views.Grid.GridView, Alan As String) As String
+        Return String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, Alan).ToString))
     End Function
 
     ''' <summary>Presses a Yazdır button; returns what the label dialog was handed.</summary>

@@ -59,20 +59,16 @@ Public Class CariTestleri
         Return F
     End Function
 
-    Private Function Kodlar(V As DevExpress.XtraGrid.Views.Grid.GridView) As String
-        Return String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, "CARKOD").ToString))
-    End Function
-
     Public Sub C6_Listele_AraliktaBakiyeIsaretiyle()
         Dim F = Listele(True, False, False)
-        Esit("C001,C004", Kodlar(F.GridViewCarKart))
+        Esit("C001,C004", Degerler(F.GridViewCarKart, "CARKOD"))
         Esit(3, CInt(F.GridViewCarKart.GetRowCellValue(1, "ETIKETMIK")))
         Dogru(F.TabPageListe.PageVisible And F.XtraTabControl1.SelectedTabPage Is F.TabPageListe)
         Dogru(F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
         F = Listele(False, True, True)
-        Esit("C002,C003,C005,C006", Kodlar(F.GridViewCarKart))
+        Esit("C002,C003,C005,C006", Degerler(F.GridViewCarKart, "CARKOD"))
         F = Listele(True, False, True)
-        Esit("C001,C002,C004,C005", Kodlar(F.GridViewCarKart))
+        Esit("C001,C002,C004,C005", Degerler(F.GridViewCarKart, "CARKOD"))
     End Sub
 
     Public Sub C8_DisaVer_SatirlariYazar()

@@ -13,20 +13,11 @@ Public Class FaturaTestleri
         Esit("Deniz Tekstil", F.txtCarUnvan2.Text)
         Esit(F.txtFatTar1.Text, F.txtFatTar2.Text)
         Esit("F0004", F.txtFatNo2.Text)
-        Yanitla(Of ObredexCariForms.FrmListCarKart)(Sub(L)
-                                                       L.Liste.CurrentCell = L.Liste.Rows(0).Cells(0)
-                                                       L.btnTamam.PerformClick()
-                                                   End Sub)
         F.txtFatCarKod2.Text = "Bere"
-        F.txtFatCarKod2.PerformClick(F.txtFatCarKod2.Properties.Buttons(0))
+        Sec(Of ObredexCariForms.FrmListCarKart)(F.txtFatCarKod2, "C002")
         Esit("C002", F.txtFatCarKod2.Text)
         Esit("Bereket Market", F.txtCarUnvan2.Text)
     End Sub
-
-    Private Function Numaralar(F As FrmFaturaMenu) As String
-        Dim V = F.GridViewFaturaEtiket
-        Return String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, "FATFISEVRAKNO1").ToString))
-    End Function
 
     Public Sub F3_Listele_TarihVeNumaraAraliklari()
         Dim F = Ac(New FrmFaturaMenu)
@@ -38,18 +29,18 @@ Public Class FaturaTestleri
         F.txtFatTar1.EditValue = New Date(2026, 2, 1)
         F.txtFatTar2.EditValue = Nothing
         F.BtnListele.PerformClick()
-        Esit("F0003,F0004,F0005,F0006", Numaralar(F))
+        Esit("F0003,F0004,F0005,F0006", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
         Dogru(F.TabPageList.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
         F.txtFatTar1.EditValue = Nothing
         F.txtFatTar2.EditValue = New Date(2026, 2, 14)
         F.BtnListele.PerformClick()
-        Esit("F0001,F0002,F0003", Numaralar(F), "gün başına kadar")
+        Esit("F0001,F0002,F0003", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"), "gün başına kadar")
         F.txtFatTar2.EditValue = Nothing
         F.CheckEdit1.Checked = True
         F.txtFatNo1.Text = "F0002"
         F.txtFatNo2.Text = "F0003"
         F.BtnListele.PerformClick()
-        Esit("F0002,F0003", Numaralar(F))
+        Esit("F0002,F0003", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
     End Sub
 
     Public Sub F4_KriterTemizle_TarihleriBugüneAlir()

@@ -1,22 +1,11 @@
 ''' <summary>Üretim etiket (FrmUretimMenu): U1-U5.</summary>
 Public Class UretimTestleri
 
-    Private Function Liste(Of T As Form)(Kutu As DevExpress.XtraEditors.ButtonEdit) As String
-        Dim Satirlar As String = Nothing
-        Yanitla(Of T)(Sub(F)
-                          Dim L As Object = F
-                          Satirlar = String.Join(",", CType(L.Liste.Rows, DataGridViewRowCollection).Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
-                          L.btnIptal.PerformClick()
-                      End Sub)
-        Kutu.PerformClick(Kutu.Properties.Buttons(0))
-        Return Satirlar
-    End Function
-
     Public Sub U1_Listeler_Acilir()
         Dim F = Ac(New FrmUretimMenu)
-        Esit("HAT1,HAT2", Liste(Of ObredexForms.FrmListOzkod)(F.txtOzKod12))
-        Esit("P2601,P2602,P2603", Liste(Of ObredexStokForms.FrmListParti)(F.txturtparti2))
-        Esit("REC001,REC002,REC003,REC004", Liste(Of ObredexUretimForms.FrmUretimEmirList)(F.txtUrtRecKod))
+        Esit("HAT1,HAT2", String.Join(",", Sec(Of ObredexForms.FrmListOzkod)(F.txtOzKod12, Nothing)))
+        Esit("P2601,P2602,P2603", String.Join(",", Sec(Of ObredexStokForms.FrmListParti)(F.txturtparti2, Nothing)))
+        Esit("REC001,REC002,REC003,REC004", String.Join(",", Sec(Of ObredexUretimForms.FrmUretimEmirList)(F.txtUrtRecKod, Nothing)))
     End Sub
 
     Public Sub U4_Listele_AraliktakiReceteler()
@@ -36,7 +25,7 @@ Public Class UretimTestleri
         F.txtOzKod5.Text = "P1"
         F.BtnListele.PerformClick()
         Dim V = F.GridViewUrtEtiket
-        Esit("REC001", String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, "URTRECKOD").ToString)), "14:30 kaydı gün sınırının dışında")
+        Esit("REC001", Degerler(V, "URTRECKOD"), "14:30 kaydı gün sınırının dışında")
         Dogru(F.TabPageListe.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
         F.txtUrtTar2.EditValue = New Date(2026, 2, 21)
         F.BtnListele.PerformClick()
