@@ -61,7 +61,7 @@ Public Class FrmDizaynList
                         If My.Computer.FileSystem.FileExists(ObredexCommon.Islemler.Path.DizaynPath & "\" & dizaynfile) Then
 
                         Else
-                            Msg.Mesaj("Yazıcı Bulunamadı ...", True)
+                            Msg.Mesaj("Etiket Dizaynı Bulunamadı ...", True)
                             Exit Sub
                         End If
                         Dim sorgu As String = ""

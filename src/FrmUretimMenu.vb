@@ -399,21 +399,21 @@ FROM URTRECKART WHERE
             sorgu.Parameters.AddWithValue("@pIlkTar1", CDate(txtUrtTar1.EditValue).ToString("yyyyMMdd"))
             sorgu.Parameters.AddWithValue("@pRecKod", txtUrtRecKod.Text.Trim)
             sorgu.Parameters.AddWithValue("@pRecAciklama", txtUrtRecAciklama.Text.Trim)
-            ' Boxes are sent trimmed, exactly as typed. An empty box becomes an empty string, not
-            ' NULL, and the query compares it as a value.
-            sorgu.Parameters.AddWithValue("@pOzKod1", txtOzKod1.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod2", txtOzKod2.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod3", txtOzKod3.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod4", txtOzKod4.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod5", txtOzKod5.Text.Trim)
+            ' Boxes are sent trimmed, exactly as typed. An empty special-code box is sent as NULL,
+            ' so the query's IS NULL branch leaves that code unfiltered.
+            sorgu.Parameters.AddWithValue("@pOzKod1", If(txtOzKod1.Text.Trim = "", CObj(DBNull.Value), txtOzKod1.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod2", If(txtOzKod2.Text.Trim = "", CObj(DBNull.Value), txtOzKod2.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod3", If(txtOzKod3.Text.Trim = "", CObj(DBNull.Value), txtOzKod3.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod4", If(txtOzKod4.Text.Trim = "", CObj(DBNull.Value), txtOzKod4.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod5", If(txtOzKod5.Text.Trim = "", CObj(DBNull.Value), txtOzKod5.Text.Trim))
             sorgu.Parameters.AddWithValue("@pIlkTar2", CDate(txtUrtTar2.EditValue).ToString("yyyyMMdd"))
             sorgu.Parameters.AddWithValue("@pRecKod2", txtUrtRecKod2.Text.Trim)
             sorgu.Parameters.AddWithValue("@pRecAciklama2", txtUrtRecAciklama2.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod12", txtOzKod12.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod22", txtOzKod22.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod32", txtOzKod32.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod42", txtOzKod42.Text.Trim)
-            sorgu.Parameters.AddWithValue("@pOzKod52", txtOzKod52.Text.Trim)
+            sorgu.Parameters.AddWithValue("@pOzKod12", If(txtOzKod12.Text.Trim = "", CObj(DBNull.Value), txtOzKod12.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod22", If(txtOzKod22.Text.Trim = "", CObj(DBNull.Value), txtOzKod22.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod32", If(txtOzKod32.Text.Trim = "", CObj(DBNull.Value), txtOzKod32.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod42", If(txtOzKod42.Text.Trim = "", CObj(DBNull.Value), txtOzKod42.Text.Trim))
+            sorgu.Parameters.AddWithValue("@pOzKod52", If(txtOzKod52.Text.Trim = "", CObj(DBNull.Value), txtOzKod52.Text.Trim))
 
 
             sorgu.ExecuteNonQuery()

@@ -55,8 +55,8 @@ Public Class FrmUrunBakiyeSifirlama
     End Sub
 
     ''' <summary>
-    ''' This handler is attached to both product-code boxes, but Enter always looks up the text of
-    ''' the first box.
+    ''' This handler is attached to both product-code boxes. Enter looks up the text of the box it
+    ''' was pressed in and fills that box and its own name box.
     ''' </summary>
     Private Sub txtStkKod_KeyDown(sender As Object, e As KeyEventArgs) Handles txtStkKod2.KeyDown, txtStkKod.KeyDown
         Try
@@ -80,6 +80,8 @@ Public Class FrmUrunBakiyeSifirlama
 
             End If
             If e.KeyCode = Keys.Enter Then
+                Dim Kod = If(sender Is txtStkKod2, txtStkKod2, txtStkKod)
+                Dim Cins = If(sender Is txtStkKod2, txtStkCins2, txtStkCins)
                 Try
                     If Baglan.State = ConnectionState.Open Then
                         Baglan.Close()
@@ -90,12 +92,12 @@ Public Class FrmUrunBakiyeSifirlama
                     ' This is an exact-code match. When it finds nothing, the typed text and the
                     ' name box are left as they are.
                     Komut.CommandText = "SELECT STKKOD,STKCINSI FROM " & ObredexCommon.Islemler.SirketName & "..STKKART WITH(NOLOCK) WHERE STKKOD=@STKKOD"
-                    Komut.Parameters.AddWithValue("@STKKOD", txtStkKod.Text)
+                    Komut.Parameters.AddWithValue("@STKKOD", Kod.Text)
 
                     Dim oku = Komut.ExecuteReader
                     If oku.Read Then
-                        txtStkKod.Text = oku.Item("STKKOD")
-                        txtStkCins.Text = oku.Item("STKCINSI")
+                        Kod.Text = oku.Item("STKKOD")
+                        Cins.Text = oku.Item("STKCINSI")
                         oku.Close()
                     Else
                         oku.Close()

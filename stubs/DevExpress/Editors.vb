@@ -238,7 +238,11 @@ Namespace DevExpress.XtraEditors
             AddHandler Kutu.TextChanged, Sub(s, e) OnTextChanged(e)
             AddHandler Kutu.KeyDown, Sub(s, e) TusBasildi(e)
             AddHandler Kutu.KeyUp, Sub(s, e) OnKeyUp(e)
-            AddHandler Kutu.KeyPress, Sub(s, e) OnKeyPress(e)
+            AddHandler Kutu.KeyPress, Sub(s, e)
+                                          ' A key pressed with Ctrl (without Alt) types no character, as in a Windows edit box.
+                                          e.Handled = (ModifierKeys And (Keys.Control Or Keys.Alt)) = Keys.Control
+                                          OnKeyPress(e)
+                                      End Sub
         End Sub
 
         Protected Overridable Function OzellikOlustur() As RepositoryItemTextEdit

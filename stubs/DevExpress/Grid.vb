@@ -17,7 +17,7 @@ Namespace DevExpress.XtraGrid
         Private kaynak As Object
         Private anaGorunum As BaseView
         ''' <summary>The DataGridView that shows the main view.</summary>
-        Public ReadOnly Property Izgara As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False,
+        Public ReadOnly Property Izgara As DataGridView = New TasinirIzgara With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False,
             .AllowUserToDeleteRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = SystemColors.Window}
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
@@ -63,6 +63,33 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>A DataGridView whose column headers the user can drag to another place; a header dropped on another header takes its place.</summary>
+    Friend Class TasinirIzgara
+        Inherits DataGridView
+        Private tasinan As DataGridViewColumn
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim h = HitTest(e.X, e.Y)
+            tasinan = Nothing
+            If h.Type = DataGridViewHitTestType.ColumnHeader Then
+                ' A press near a header's edge resizes the column and moves nothing.
+                Dim r = GetColumnDisplayRectangle(h.ColumnIndex, False)
+                If e.X > r.Left + 5 AndAlso e.X < r.Right - 5 Then tasinan = Columns(h.ColumnIndex)
+            End If
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        ' Released on another header, the press is a drop, not a click that sorts.
+        Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+            Dim k = TryCast(tasinan?.Tag, GridColumn), hedef = TryCast(Columns(e.ColumnIndex).Tag, GridColumn)
+            If k Is Nothing OrElse hedef Is Nothing OrElse k Is hedef Then
+                MyBase.OnColumnHeaderMouseClick(e)
+            Else
+                BeginInvoke(Sub() k.View.KolonTasi(k, hedef))
+            End If
         End Sub
     End Class
 End Namespace
@@ -114,7 +141,7 @@ Namespace DevExpress.XtraGrid.Columns
         Friend View As GridView
         Private baslik, alan As String
         Private gorunur As Boolean
-        Private sira As Integer = -1
+        Friend sira As Integer = -1
         Friend genislik As Integer = 75
         Private duzenleyici As RepositoryItem
         Public Property Name As String
@@ -273,6 +300,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Const SecimKolonu As String = "__secim"
         Private otomatik As Boolean
         Private odak As Integer = -1
+        Private bagliTablo As DataTable
         Private ReadOnly secililer As New HashSet(Of DataRow)
         ''' <summary>The rows the view shows, in their shown order; Nothing when there is no data.</summary>
         Public ReadOnly Property Gorunum As DataView
@@ -298,6 +326,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _Gorunum = If(TypeOf ds Is DataTable, New DataView(DirectCast(ds, DataTable)), TryCast(ds, DataView))
             secililer.Clear()
             odak = If(DataRowCount > 0, 0, -1)
+            ' The view follows the columns its table gains after binding, as a Fill into a bound table adds them.
+            If bagliTablo IsNot Nothing Then RemoveHandler bagliTablo.Columns.CollectionChanged, AddressOf TabloKolonlariDegisti
+            bagliTablo = Gorunum?.Table
+            If bagliTablo IsNot Nothing Then AddHandler bagliTablo.Columns.CollectionChanged, AddressOf TabloKolonlariDegisti
             If Gorunum IsNot Nothing AndAlso (otomatik OrElse Columns.Count = 0) Then
                 otomatik = True
                 Columns.Clear()
@@ -311,6 +343,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             KolonlariKur()
             iz.DataSource = Gorunum
             SecimiGoster()
+        End Sub
+
+        Private Sub TabloKolonlariDegisti(sender As Object, e As CollectionChangeEventArgs)
+            Bagla()
         End Sub
 
         ''' <summary>Rebuilds the DataGridView's columns from Columns and the options.</summary>
@@ -346,6 +382,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 iz.Columns.Add(dc)
             Next
             SecimiGoster()
+        End Sub
+
+        ''' <summary>Puts a visible column at another's place (as VisibleIndex) and shows the new order.</summary>
+        Friend Sub KolonTasi(k As GridColumn, hedef As GridColumn)
+            Dim sira = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList
+            Dim yer = sira.IndexOf(hedef)
+            sira.Remove(k)
+            sira.Insert(yer, k)
+            For i = 0 To sira.Count - 1
+                sira(i).sira = i
+            Next
+            Izgara.DataSource = Nothing
+            KolonlariKur()
+            Izgara.DataSource = Gorunum
         End Sub
 
         Private ReadOnly Property KutuSecimi As Boolean
@@ -414,7 +464,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
             Dim r = GetDataRow(rowHandle)
-            If r Is Nothing OrElse Not r.Table.Columns.Contains(fieldName) Then Return Nothing
+            If r Is Nothing OrElse Not r.Table.Columns.Contains(If(fieldName, "")) Then Return Nothing
             Return r(fieldName)
         End Function
 

@@ -76,6 +76,11 @@ Namespace DevExpress.XtraTab
         Friend Sub Esitle()
             Dim secili = SelectedTab
             Dim gorunenler = TabPages.Where(Function(p) p.PageVisible).ToList
+            ' A selected page about to be hidden first hands the selection to a page that stays.
+            If secili IsNot Nothing AndAlso Not gorunenler.Contains(secili) Then
+                secili = MyBase.TabPages.Cast(Of TabPage).FirstOrDefault(Function(p) gorunenler.Contains(p))
+                If secili IsNot Nothing Then SelectedTab = secili
+            End If
             For Each p In MyBase.TabPages.Cast(Of TabPage).ToList
                 If Not gorunenler.Contains(p) Then MyBase.TabPages.Remove(p)
             Next

@@ -29,9 +29,13 @@ Public Class BakiyeTestleri
         Esit("S002", F.txtStkKod2.Text)
         Esit("Şeker 1 kg", F.txtStkCins2.Text)
         Esit("BEYAZ", F.txtOzKod32.Text)
+        F.txtStkKod2.Text = "S004"
+        Tus(F.txtStkKod2, Keys.Enter)
+        Esit("Pamuk İplik", F.txtStkCins2.Text, "ikinci kutuda Enter")
+        Esit("S002 Şeker 1 kg", F.txtStkKod.Text & " " & F.txtStkCins.Text, "ilk kutu değişmez")
         F.txtStkKod2.Text = "S00"
-        Sec(Of ObredexStokForms.FrmListStk)(F.txtStkKod2, "S004")
-        Esit("Pamuk İplik", F.txtStkCins2.Text)
+        Sec(Of ObredexStokForms.FrmListStk)(F.txtStkKod2, "S001")
+        Esit("Un 50 kg", F.txtStkCins2.Text)
         Esit("BEYAZ,MAVI,SIYAH", String.Join(",", Sec(Of ObredexForms.FrmListOzkod)(F.txtOzKod3, "MAVI").OrderBy(Function(k) k)))
         Esit("MAVI", F.txtOzKod3.Text)
         Sec(Of ObredexStokForms.FrmListDepo)(F.txtDepoKod, "D02")
@@ -93,9 +97,11 @@ Public Class BakiyeTestleri
         For Each i In {0, 1, 3}
             F.GridView1.SelectRow(i)
         Next
+        F.GridControl1.Izgara.Focus()
         MesajlariYanitla(True, True)
         F.BtnBaslat.PerformClick()
         Esit("İşlem Başarıyla Tamamlandı ...", Mesajlar(1))
+        F.Refresh()
         Dim Fisler = Sorgula("SELECT STKFISREFNO, STKFISTIPI, STKFISGCFLAG FROM STKFIS WHERE STKFISREFNO > 4 ORDER BY STKFISREFNO")
         Esit("8/7/2 9/6/1", String.Join(" ", Fisler.AsEnumerable.Select(Function(r) r(0) & "/" & r(1) & "/" & r(2))))
         Dim Satirlar = Sorgula("SELECT STKHARREFNO, STKHARSTKKOD, STKHARMIKTAR, STKHARGCFLAG FROM STKHAR WHERE STKHARREFNO > 4 ORDER BY STKHARREFNO, STKHARSIRANO")

@@ -12,6 +12,8 @@ Module Calistirici
     <STAThread>
     Function Main(args As String()) As Integer
         TorvaBex.Baslat.Baglan()
+        ' An exception while a window paints or handles a message fails the running test.
+        AddHandler Application.ThreadException, Sub(s, e) YanitHatasi = e.Exception
         Dim Bekci As New Timer With {.Interval = 500}
         AddHandler Bekci.Tick, AddressOf Kapatici
         Bekci.Start()
@@ -118,6 +120,24 @@ Module Calistirici
     ''' <summary>The listed values of one field, in the grid's order, joined with commas.</summary>
     Public Function Degerler(V As DevExpress.XtraGrid.Views.Grid.GridView, Alan As String) As String
         Return String.Join(",", Enumerable.Range(0, V.DataRowCount).Select(Function(i) V.GetRowCellValue(i, Alan).ToString))
+    End Function
+
+    ''' <summary>The values the grid shows in one field's column, row by row, joined with commas.</summary>
+    Public Function Hucreler(G As DevExpress.XtraGrid.GridControl, Alan As String) As String
+        Dim Kolon = G.Izgara.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.DataPropertyName = Alan)
+        Return String.Join(",", G.Izgara.Rows.Cast(Of DataGridViewRow).Select(Function(r) If(r.Cells(Kolon.Index).Value, "").ToString))
+    End Function
+
+    ''' <summary>Presses a Dışa Ver button and saves the export to a new file; returns its lines.</summary>
+    Public Function DisaVer(Dugme As DevExpress.XtraBars.BarItem) As String()
+        Dim Dosya = IO.Path.GetTempFileName()
+        Yanitla(Of ObredexForms.FrmExport)(Sub(E)
+                                              E.txtDosya.Text = Dosya
+                                              MesajiYanitla()
+                                              E.btnKaydet.PerformClick()
+                                          End Sub)
+        Dugme.PerformClick()
+        Return IO.File.ReadAllLines(Dosya)
     End Function
 
     ''' <summary>Presses a Yazdır button; returns what the label dialog was handed.</summary>

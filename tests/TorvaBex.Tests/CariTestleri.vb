@@ -73,14 +73,7 @@ Public Class CariTestleri
 
     Public Sub C8_DisaVer_SatirlariYazar()
         Dim F = Listele(True, False, False)
-        Dim Dosya = IO.Path.GetTempFileName()
-        Yanitla(Of ObredexForms.FrmExport)(Sub(E)
-                                              E.txtDosya.Text = Dosya
-                                              MesajiYanitla()
-                                              E.btnKaydet.PerformClick()
-                                          End Sub)
-        F.BtnDisaVer.PerformClick()
-        Dim Satirlar = IO.File.ReadAllLines(Dosya)
+        Dim Satirlar = DisaVer(F.BtnDisaVer)
         Esit(3, Satirlar.Length)
         Dogru(Satirlar(2).StartsWith("C004;Deniz Tekstil") And Satirlar(2).EndsWith(";3"), Satirlar(2))
     End Sub
@@ -88,7 +81,7 @@ Public Class CariTestleri
     Public Sub C9_Yazdir_EtiketEkraninaKodlariVerir()
         Dim F = Listele(True, False, False)
         Dim Bilgi = YazdirBilgisi(F.BtnYazdir)
-        Dogru(Bilgi.Contains("EtiketCari") And Bilgi.Contains("C001") And Bilgi.Contains("C006") And Bilgi.Contains("3"), Bilgi)
+        Dogru(Bilgi.Contains("EtiketCari") And Bilgi.Contains("C001") And Bilgi.Contains("C006") And Bilgi.Contains("3: 3"), Bilgi)
     End Sub
 
     Public Sub C5_CtrlArti_IlkKriterleriIkinciyeKopyalar()
@@ -114,14 +107,12 @@ Public Class CariTestleri
     End Sub
 
     Public Sub C7_KriterTemizle_HerSeyiSiler()
-        Dim F = Ac(New FrmCariMenu)
-        F.txtCarKod1.Text = "C001"
+        Dim F = Listele(True, False, False)
         F.txtCarOzKod32.Text = "X"
         F.txtCarSektor.Text = "S"
-        F.txtCarBorcBakiye.Checked = True
-        F.TabPageListe.PageVisible = True
-        F.BtnDisaVer.Enabled = True
+        F.GridControlCarKart.Izgara.Focus()
         F.BtnKriterTemizle.PerformClick()
+        F.Refresh()
         Esit("", F.txtCarKod1.Text)
         Esit("", F.txtCarOzKod32.Text)
         Esit("", F.txtCarSektor.Text)

@@ -139,7 +139,7 @@ Public Class DizaynTestleri
         F.ComboBoxEdit1.SelectedItem = "PDF"
         MesajiYanitla()
         F.GridView1.HucreDugmesiTikla(0, F.GridColumn3)
-        Esit("Yazıcı Bulunamadı ...", Mesaj)
+        Esit("Etiket Dizaynı Bulunamadı ...", Mesaj)
         Dim PdfKlasoru = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         IO.Directory.CreateDirectory(PdfKlasoru)
         Dim Onceki = IO.Directory.GetFiles(PdfKlasoru)

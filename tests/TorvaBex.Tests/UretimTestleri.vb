@@ -8,14 +8,30 @@ Public Class UretimTestleri
         Esit("REC001,REC002,REC003,REC004", String.Join(",", Sec(Of ObredexUretimForms.FrmUretimEmirList)(F.txtUrtRecKod, Nothing)))
     End Sub
 
-    Public Sub U4_Listele_AraliktakiReceteler()
+    ''' <summary>Lists REC001-REC004, A-Z over 2026 with every special-code box empty, and shows the list.</summary>
+    Private Function Listele() As FrmUretimMenu
         Dim F = Ac(New FrmUretimMenu)
         F.txtUrtTar1.EditValue = New Date(2026, 1, 1)
-        F.txtUrtTar2.EditValue = New Date(2026, 2, 20, 18, 0, 0)
+        F.txtUrtTar2.EditValue = New Date(2026, 12, 31)
         F.txtUrtRecKod.Text = "REC001"
         F.txtUrtRecKod2.Text = "REC004"
         F.txtUrtRecAciklama.Text = "A"
         F.txtUrtRecAciklama2.Text = "Z"
+        F.BtnListele.PerformClick()
+        F.XtraTabControl1.SelectedTabPage = F.TabPageListe
+        Application.DoEvents()
+        Return F
+    End Function
+
+    Public Sub U4_Listele_AraliktakiReceteler()
+        Dim F = Listele()
+        Dim G = F.GridControlUrtEtiket
+        Esit("REC001,REC002,REC003,REC004", Hucreler(G, "URTRECKOD"), "boş özel kodlar süzmez")
+        Dogru(F.TabPageListe.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
+        F.txtOzKod1.Text = "HAT2"
+        F.txtOzKod12.Text = "HAT2"
+        F.BtnListele.PerformClick()
+        Esit("REC003,REC004", Hucreler(G, "URTRECKOD"), "ikinci listeleme")
         For Each K In {F.txtOzKod1, F.txtOzKod2, F.txtOzKod3, F.txtOzKod4}
             K.Text = "A"
         Next
@@ -23,13 +39,13 @@ Public Class UretimTestleri
             K.Text = "Z"
         Next
         F.txtOzKod5.Text = "P1"
+        F.txtUrtTar2.EditValue = New Date(2026, 2, 20, 18, 0, 0)
         F.BtnListele.PerformClick()
-        Dim V = F.GridViewUrtEtiket
-        Esit("REC001", Degerler(V, "URTRECKOD"), "14:30 kaydı gün sınırının dışında")
-        Dogru(F.TabPageListe.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
+        Esit("REC001", Hucreler(G, "URTRECKOD"), "14:30 kaydı gün sınırının dışında")
         F.txtUrtTar2.EditValue = New Date(2026, 2, 21)
         F.BtnListele.PerformClick()
-        Esit(2, V.DataRowCount)
+        Esit("REC001,REC003", Hucreler(G, "URTRECKOD"))
+        Esit("HAT1,HAT2", Hucreler(G, "URTRECOZKOD1"))
     End Sub
 
     Public Sub U2_CtrlArti_CiftleriKopyalar()
@@ -82,16 +98,16 @@ Public Class UretimTestleri
         Dogru(Not F.TabPageListe.PageVisible, "liste gösterilmez")
     End Sub
 
-    Public Sub U5_Temizle_HerSeyiSifirlar()
-        Dim F = Ac(New FrmUretimMenu)
+    Public Sub U5_DisaVer_Temizle_HerSeyiSifirlar()
+        Dim F = Listele()
+        Dim Satirlar = DisaVer(F.BtnDisaVer)
+        Esit(5, Satirlar.Length, "başlık ve dört reçete")
+        Dogru(Satirlar(4).StartsWith("REC004;Börek Reçetesi;") And Satirlar(4).EndsWith(";P3;"), Satirlar(4))
         F.txtOzKod1.Text = "A"
-        F.txtUrtRecKod.Text = "R001"
         F.txtUrtParti1.Text = "P"
-        F.txtUrtTar1.EditValue = New Date(2020, 1, 1)
         F.ChkUrtMiktar.Checked = True
-        F.TabPageListe.PageVisible = True
-        F.BtnDisaVer.Enabled = True
         F.BtnTemizle.PerformClick()
+        F.Refresh()
         Esit("", F.txtOzKod1.Text)
         Esit("", F.txtUrtRecKod.Text)
         Esit("", F.txtUrtParti1.Text)
