@@ -337,6 +337,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Columns.Add(New GridColumn With {.Name = "col" & c.ColumnName, .FieldName = c.ColumnName, .Caption = c.ColumnName, .Visible = True, .VisibleIndex = c.Ordinal})
                 Next
             End If
+            Goster()
+        End Sub
+
+        ''' <summary>Binds the DataGridView anew to the columns and the rows of the view.</summary>
+        Private Sub Goster()
             Dim iz = Izgara
             If iz Is Nothing Then Return
             iz.DataSource = Nothing
@@ -393,9 +398,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For i = 0 To sira.Count - 1
                 sira(i).sira = i
             Next
-            Izgara.DataSource = Nothing
-            KolonlariKur()
-            Izgara.DataSource = Gorunum
+            Goster()
         End Sub
 
         Private ReadOnly Property KutuSecimi As Boolean
