@@ -109,9 +109,11 @@ AND URTHARSIRANO=@KOD2"
                             Dim rprt As New Rapor
                             Dim prt As New ReportPrintTool(rprt, False)
                             If modul = "Kullanıcı Tanımlı" Then
-                                ' The report is bound to the whole pending table here, not to one
-                                ' row.
-                                rprt.DataSource = dt
+                                ' The report is bound to the pending row alone, so each row prints
+                                ' its own label.
+                                Dim Satir As DataTable = dt.Clone
+                                Satir.ImportRow(dt.Rows(i))
+                                rprt.DataSource = Satir
                             Else
                                 Dim da As New SqlDataAdapter(cmd)
                                 ' This local dt shadows the form's dt only inside this Else, so
@@ -145,6 +147,8 @@ AND URTHARSIRANO=@KOD2"
 
                     Catch ex As Exception
                         Msg.Hata(ex)
+                    Finally
+                        If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     End Try
                 End If
             End If

@@ -72,6 +72,8 @@ Public Class FrmDizaynTanim
                 pv.ShowDialog()
             End If
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub txtetiketname_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtetiketname.ButtonClick
@@ -151,7 +153,7 @@ Public Class FrmDizaynTanim
             End If
             Msg.Mesaj(Msg.Saved, False)
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class FrmFaturaMenu
             Dim DisaAktar As New ObredexForms.FrmExport(GridViewFaturaEtiket, "Fatura Etiketleri")
             DisaAktar.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -56,10 +56,12 @@ Public Class FrmFaturaMenu
 
             Dim sqlCmd As New SqlCommand
             sqlCmd.Connection = Baglan
-            ' Dates go in as display text. In the SQL an empty date becomes NULL and is widened to
-            ' 1900-01-01 or 9999-12-31, so a blank end leaves that side of the range open.
-            sqlCmd.Parameters.AddWithValue("@PTARIH1", txtFatTar1.Text.Trim())
-            sqlCmd.Parameters.AddWithValue("@PTARIH2", txtFatTar2.Text.Trim())
+            ' Dates go in as yyyyMMdd text, which converts the same way under any SQL Server
+            ' language or DATEFORMAT setting; the end date reaches the last moment of its day. In
+            ' the SQL an empty date becomes NULL and is widened to 1900-01-01 or 9999-12-31, so a
+            ' blank end leaves that side of the range open.
+            sqlCmd.Parameters.AddWithValue("@PTARIH1", If(txtFatTar1.Text.Trim() = "", "", CDate(txtFatTar1.EditValue).ToString("yyyyMMdd")))
+            sqlCmd.Parameters.AddWithValue("@PTARIH2", If(txtFatTar2.Text.Trim() = "", "", CDate(txtFatTar2.EditValue).ToString("yyyyMMdd") & " 23:59:59.997"))
             sqlCmd.Parameters.AddWithValue("@PCARKOD1", txtFatCarKod1.Text.Trim)
             sqlCmd.Parameters.AddWithValue("@PCARKOD2", txtFatCarKod2.Text.Trim)
             sqlCmd.Parameters.AddWithValue("@PCARUNVAN1", txtCarUnvan1.Text.Trim)

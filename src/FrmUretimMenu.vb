@@ -24,7 +24,7 @@ Public Class FrmUretimMenu
 
             f.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -34,7 +34,7 @@ Public Class FrmUretimMenu
 
             f.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -48,7 +48,7 @@ Public Class FrmUretimMenu
             Islem.ShowDialog()
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -58,7 +58,7 @@ Public Class FrmUretimMenu
 
             f.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -68,7 +68,7 @@ Public Class FrmUretimMenu
 
             f.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -78,7 +78,7 @@ Public Class FrmUretimMenu
 
             f.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -224,6 +224,7 @@ Public Class FrmUretimMenu
             Dim secim As New FrmUretimEmirList(False)
             secim.ShowDialog()
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub SimpleButton3_Click(sender As System.Object, e As System.EventArgs)
@@ -392,10 +393,11 @@ FROM URTRECKART WHERE
     AND (URTRECOZKOD2 BETWEEN @URTRECOZKOD2 AND @URTRECOZKOD22 OR @URTRECOZKOD2 IS NULL OR @URTRECOZKOD22 IS NULL)
     AND (URTRECOZKOD3 BETWEEN @URTRECOZKOD3 AND @URTRECOZKOD32 OR @URTRECOZKOD3 IS NULL OR @URTRECOZKOD32 IS NULL)
     AND (URTRECOZKOD4 BETWEEN @URTRECOZKOD4 AND @URTRECOZKOD42 OR @URTRECOZKOD4 IS NULL OR @URTRECOZKOD42 IS NULL)
-    AND (URTRECOZKOD5 = @URTRECOZKOD5 OR @URTRECOZKOD5 IS NULL)"
+    AND (URTRECOZKOD5 BETWEEN @URTRECOZKOD5 AND @URTRECOZKOD52 OR @URTRECOZKOD5 IS NULL OR @URTRECOZKOD52 IS NULL)"
             ' A yyyyMMdd string converts to DATETIME the same way under any SQL Server language or
-            ' DATEFORMAT setting. The time of day is dropped, so each bound is midnight of its
-            ' date. A row stamped at 15:00 on the end date therefore lies above the upper bound.
+            ' DATEFORMAT setting. The time of day is dropped: the lower bound is midnight of its
+            ' date and the upper bound the last moment of its date, so a row stamped at 15:00 on
+            ' the end date is listed.
             sorgu.Parameters.AddWithValue("@pIlkTar1", CDate(txtUrtTar1.EditValue).ToString("yyyyMMdd"))
             sorgu.Parameters.AddWithValue("@pRecKod", txtUrtRecKod.Text.Trim)
             sorgu.Parameters.AddWithValue("@pRecAciklama", txtUrtRecAciklama.Text.Trim)
@@ -407,7 +409,7 @@ FROM URTRECKART WHERE
             sorgu.Parameters.AddWithValue("@pOzKod3", OzKod(txtOzKod3))
             sorgu.Parameters.AddWithValue("@pOzKod4", OzKod(txtOzKod4))
             sorgu.Parameters.AddWithValue("@pOzKod5", OzKod(txtOzKod5))
-            sorgu.Parameters.AddWithValue("@pIlkTar2", CDate(txtUrtTar2.EditValue).ToString("yyyyMMdd"))
+            sorgu.Parameters.AddWithValue("@pIlkTar2", CDate(txtUrtTar2.EditValue).ToString("yyyyMMdd") & " 23:59:59.997")
             sorgu.Parameters.AddWithValue("@pRecKod2", txtUrtRecKod2.Text.Trim)
             sorgu.Parameters.AddWithValue("@pRecAciklama2", txtUrtRecAciklama2.Text.Trim)
             sorgu.Parameters.AddWithValue("@pOzKod12", OzKod(txtOzKod12))
@@ -435,6 +437,7 @@ FROM URTRECKART WHERE
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
 
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub

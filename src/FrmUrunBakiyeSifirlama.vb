@@ -341,9 +341,9 @@ and STKBAKIYE<>0"
                 SQL.ExecuteNonQuery()
                 ' The next number is the larger of the stored counter and the highest slip number
                 ' plus one. For example, a counter of 40 with a highest slip of 52 gives 53. With
-                ' no counter row the query returns no row, and CInt turns that into 0.
+                ' no counter row MAX gives NULL, so the highest slip number plus one is used.
                 SQL.CommandText = "(SELECT CASE WHEN A.HARREFDEGER>A.NOTREFNO+1 THEN A.HARREFDEGER ELSE A.NOTREFNO+1 END as NO  
-FROM (SELECT ISNULL(HARREFDEGER,0) AS HARREFDEGER,ISNULL((SELECT MAX(STKFISREFNO) FROM STKFIS),0) AS NOTREFNO FROM HARREFNO 
+FROM (SELECT ISNULL(MAX(HARREFDEGER),0) AS HARREFDEGER,ISNULL((SELECT MAX(STKFISREFNO) FROM STKFIS),0) AS NOTREFNO FROM HARREFNO 
 WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                 No = CInt(SQL.ExecuteScalar)
 
@@ -355,7 +355,8 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                 Dim StkFisTipiEksi As Integer = 6
                 Dim StkFisTipiArti As Integer = 7
 
-                Dim ANADEPO As String = ""
+                ' The slips and their lines go to the warehouse chosen in the criteria, if any.
+                Dim ANADEPO As String = txtDepoKod.Text.Trim
                 Dim NoArti As String = ""
                 If _DtArti.Rows.Count = 0 Then
                 Else
@@ -363,9 +364,10 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
 
                     ' Positive balances are posted with flag 2 and their own amount. The slip
                     ' number also serves as its document number.
+                    SQL.Parameters.AddWithValue("@ANADEPO", ANADEPO)
                     SQL.CommandText = "INSERT INTO STKFIS(STKFISTIPI,STKFISREFNO,STKFISGCFLAG,STKFISKAYNAK," & vbNewLine &
                                     "STKFISKAYONC,STKFISDEPO,STKFISANADEPO,STKFISEVRAKNO1,STKFISSEVNO)" & vbNewLine &
-                                    "VALUES('" & StkFisTipiArti & "','" & No & "','" & StkFisGcFlag & "',1,1,0,'" & ANADEPO & "','" & No.ToString & "',5)"
+                                    "VALUES('" & StkFisTipiArti & "','" & No & "','" & StkFisGcFlag & "',1,1,0,@ANADEPO,'" & No.ToString & "',5)"
                     SQL.ExecuteNonQuery()
 
                     For w = 0 To _DtArti.Rows.Count - 1
@@ -377,12 +379,14 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                         SQL.Parameters.AddWithValue("@STKKOD", Satir("STKKOD").ToString)
                         SQL.Parameters.AddWithValue("@STKCINS", Satir("STKCINSI").ToString)
                         SQL.Parameters.AddWithValue("@STKBRM", Satir("STKBIRIM").ToString)
+                        SQL.Parameters.AddWithValue("@ANADEPO", ANADEPO)
+                        SQL.Parameters.AddWithValue("@MIKTAR", Miktar)
                         ' The line number restarts at 1 on each slip.
                         SQL.CommandText = "INSERT INTO STKHAR(STKHARREFNO,STKHARTIPI,STKHARGCFLAG," & vbNewLine &
                                        "STKHARANADEPO,STKHARKAYNAK,STKHARKAYONC,STKHARSTKKOD,STKHARSTKCINS,STKHARSTKBRM,STKHARMIKTAR,STKHARSIRANO)" & vbNewLine &
                                        "VALUES('" & No & "','" & StkFisTipiArti & "','" & StkFisGcFlag & "'," & vbNewLine &
-                                       "'" & ANADEPO & "','" & 1 & "',1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
-                                       "'" & Convert.ToInt32(Miktar) & "','" & (w + 1) & "')"
+                                       "@ANADEPO,'" & 1 & "',1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
+                                       "@MIKTAR,'" & (w + 1) & "')"
                         SQL.ExecuteNonQuery()
                         SQL.Parameters.Clear()
                     Next
@@ -399,10 +403,11 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                 If _DtEksi.Rows.Count = 0 Then
                 Else
                     Dim StkFisGcFlag As Integer = 1
+                    SQL.Parameters.AddWithValue("@ANADEPO", ANADEPO)
                     SQL.CommandText = "INSERT INTO STKFIS(STKFISTIPI,STKFISREFNO,STKFISGCFLAG,STKFISKAYNAK," & vbNewLine &
                                     "STKFISKAYONC,STKFISDEPO,STKFISANADEPO,STKFISEVRAKNO1,STKFISSEVNO)" & vbNewLine &
                                     "VALUES('" & StkFisTipiEksi & "','" & No & "','" & StkFisGcFlag & "',1,1,0," & vbNewLine &
-                                    "'" & ANADEPO & "','" & No.ToString & "',5)"
+                                    "@ANADEPO,'" & No.ToString & "',5)"
                     SQL.ExecuteNonQuery()
 
                     For w = 0 To _DtEksi.Rows.Count - 1
@@ -417,11 +422,13 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                         SQL.Parameters.AddWithValue("@STKKOD", Satir("STKKOD").ToString)
                         SQL.Parameters.AddWithValue("@STKCINS", Satir("STKCINSI").ToString)
                         SQL.Parameters.AddWithValue("@STKBRM", Satir("STKBIRIM").ToString)
+                        SQL.Parameters.AddWithValue("@ANADEPO", ANADEPO)
+                        SQL.Parameters.AddWithValue("@MIKTAR", Miktar)
                         SQL.CommandText = "INSERT INTO STKHAR(STKHARREFNO,STKHARTIPI,STKHARGCFLAG," & vbNewLine &
                                        "STKHARANADEPO,STKHARKAYNAK,STKHARKAYONC,STKHARSTKKOD,STKHARSTKCINS,STKHARSTKBRM,STKHARMIKTAR,STKHARSIRANO)" & vbNewLine &
                                        "VALUES('" & No & "','" & StkFisTipiEksi & "','" & StkFisGcFlag & "'," & vbNewLine &
-                                       "'" & ANADEPO & "',1,1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
-                                       "'" & Convert.ToInt32(Miktar) & "','" & (w + 1) & "')"
+                                       "@ANADEPO,1,1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
+                                       "@MIKTAR,'" & (w + 1) & "')"
                         SQL.ExecuteNonQuery()
                         SQL.Parameters.Clear()
                     Next

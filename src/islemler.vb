@@ -8,20 +8,22 @@ Public Class islemler
 
     Public Sub xmlyaz(grid As DevExpress.XtraGrid.Views.Grid.GridView, dosyaadi As String)
         Try
-            Dim writer As New Xml.XmlTextWriter(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", System.Text.Encoding.Default)
-            writer.WriteStartDocument(True)
-            writer.Formatting = Xml.Formatting.Indented
-            writer.Indentation = 2
-            writer.WriteStartElement("Kolonlar")
-            ' Each row becomes a child element also named Kolonlar under the Kolonlar root, and
-            ' DataSet.ReadXml in xmloku reads these children back as its first table.
-            For i As Integer = 0 To grid.DataRowCount - 1
-                createNode(grid.GetRowCellValue(i, "modul").ToString.Trim, grid.GetRowCellValue(i, "sorgu").ToString.Trim, writer)
-            Next
-            writer.WriteEndElement()
-            writer.WriteEndDocument()
-            writer.Close()
+            Using writer As New Xml.XmlTextWriter(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", System.Text.Encoding.Default)
+                writer.WriteStartDocument(True)
+                writer.Formatting = Xml.Formatting.Indented
+                writer.Indentation = 2
+                writer.WriteStartElement("Kolonlar")
+                ' Each row becomes a child element also named Kolonlar under the Kolonlar root, and
+                ' DataSet.ReadXml in xmloku reads these children back as its first table.
+                For i As Integer = 0 To grid.DataRowCount - 1
+                    createNode(grid.GetRowCellValue(i, "modul").ToString.Trim, grid.GetRowCellValue(i, "sorgu").ToString.Trim, writer)
+                Next
+                writer.WriteEndElement()
+                writer.WriteEndDocument()
+            End Using
         Catch ex As Exception
+            ' The caller reports the failure; the file is closed above either way.
+            Throw
         End Try
     End Sub
 
@@ -44,21 +46,22 @@ Public Class islemler
 
     Public Sub xmlyaz2(dt As DataTable, dosyaadi As String)
         Try
-            Dim writer As New Xml.XmlTextWriter(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", System.Text.Encoding.Default)
-            writer.WriteStartDocument(True)
-            writer.Formatting = Xml.Formatting.Indented
-            writer.Indentation = 2
-            writer.WriteStartElement("Kolonlar")
-            For i As Integer = 0 To dt.Rows.Count - 1
-                ' DURUM and VARSAYILAN must hold text convertible to Boolean, because createNode2
-                ' takes Boolean parameters. Otherwise the conversion throws here, and no further
-                ' rows are written.
-                createNode2(dt.Rows(i).Item("modul").ToString.Trim, dt.Rows(i).Item("DURUM").ToString.Trim, dt.Rows(i).Item("VARSAYILAN").ToString.Trim, dt.Rows(i).Item("DOSYAADI").ToString.Trim, dt.Rows(i).Item("ETIKETADI").ToString.Trim, writer)
-            Next
-            writer.WriteEndElement()
-            writer.WriteEndDocument()
-            writer.Close()
+            Using writer As New Xml.XmlTextWriter(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", System.Text.Encoding.Default)
+                writer.WriteStartDocument(True)
+                writer.Formatting = Xml.Formatting.Indented
+                writer.Indentation = 2
+                writer.WriteStartElement("Kolonlar")
+                For i As Integer = 0 To dt.Rows.Count - 1
+                    ' DURUM and VARSAYILAN must hold text convertible to Boolean, because createNode2
+                    ' takes Boolean parameters; a blank flag is written as False.
+                    createNode2(dt.Rows(i).Item("modul").ToString.Trim, If(dt.Rows(i).Item("DURUM").ToString.Trim = "", "False", dt.Rows(i).Item("DURUM").ToString.Trim), If(dt.Rows(i).Item("VARSAYILAN").ToString.Trim = "", "False", dt.Rows(i).Item("VARSAYILAN").ToString.Trim), dt.Rows(i).Item("DOSYAADI").ToString.Trim, dt.Rows(i).Item("ETIKETADI").ToString.Trim, writer)
+                Next
+                writer.WriteEndElement()
+                writer.WriteEndDocument()
+            End Using
         Catch ex As Exception
+            ' The caller reports the failure; the file is closed above either way.
+            Throw
         End Try
     End Sub
 
@@ -94,11 +97,10 @@ Public Class islemler
 
     Public Sub xmloku(dosyaadi As String, grid As DevExpress.XtraGrid.GridControl)
         Try
-            Dim reader As Xml.XmlReader
-            reader = Xml.XmlReader.Create(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", New Xml.XmlReaderSettings())
             Dim ds As New DataSet
-            ds.ReadXml(reader)
-            reader.Close()
+            Using reader As Xml.XmlReader = Xml.XmlReader.Create(ObredexCommon.Islemler.Path.DizaynPath & "\" & dosyaadi & ".xml", New Xml.XmlReaderSettings())
+                ds.ReadXml(reader)
+            End Using
             ' The file carries no schema, so ReadXml infers every column as String.
             grid.DataSource = ds.Tables(0)
 

@@ -84,6 +84,12 @@ Public Class BakiyeTestleri
     End Sub
 
     Public Sub B6_Baslat_SeciliBakiyeleriSifirlar()
+        ' Fractional balances: S001 40.25, S002 -12.5.
+        Sorgula("UPDATE STKHAR SET STKHARMIKTAR=50.25 WHERE STKHARREFNO=1 AND STKHARSTKKOD='S001'")
+        Sorgula("UPDATE STKHAR SET STKHARMIKTAR=12.5 WHERE STKHARREFNO=2 AND STKHARSTKKOD='S002'")
+        Sorgula("UPDATE STKKART SET STKBAKIYE=40.25 WHERE STKKOD='S001'")
+        Sorgula("UPDATE STKKART SET STKBAKIYE=-12.5 WHERE STKKOD='S002'")
+        Dim Inv = Globalization.CultureInfo.InvariantCulture
         Dim F = Ac(New FrmUrunBakiyeSifirlama)
         F.BtnListele.PerformClick()
         MesajiYanitla()
@@ -98,19 +104,28 @@ Public Class BakiyeTestleri
             F.GridView1.SelectRow(i)
         Next
         F.GridControl1.Izgara.Focus()
+        F.txtDepoKod.Text = "D01"
         MesajlariYanitla(True, True)
         F.BtnBaslat.PerformClick()
         Esit("İşlem Başarıyla Tamamlandı ...", Mesajlar(1))
         F.Refresh()
-        Dim Fisler = Sorgula("SELECT STKFISREFNO, STKFISTIPI, STKFISGCFLAG FROM STKFIS WHERE STKFISREFNO > 4 ORDER BY STKFISREFNO")
-        Esit("8/7/2 9/6/1", String.Join(" ", Fisler.AsEnumerable.Select(Function(r) r(0) & "/" & r(1) & "/" & r(2))))
-        Dim Satirlar = Sorgula("SELECT STKHARREFNO, STKHARSTKKOD, STKHARMIKTAR, STKHARGCFLAG FROM STKHAR WHERE STKHARREFNO > 4 ORDER BY STKHARREFNO, STKHARSIRANO")
-        Esit("8 S001 40 2,9 S002 12 1,9 S005 3 1", String.Join(",", Satirlar.AsEnumerable.Select(Function(r) r(0) & " " & r(1) & " " & CInt(r(2)) & " " & r(3))))
+        Dim Fisler = Sorgula("SELECT STKFISREFNO, STKFISTIPI, STKFISGCFLAG, STKFISANADEPO FROM STKFIS WHERE STKFISREFNO > 4 ORDER BY STKFISREFNO")
+        Esit("8/7/2/D01 9/6/1/D01", String.Join(" ", Fisler.AsEnumerable.Select(Function(r) r(0) & "/" & r(1) & "/" & r(2) & "/" & r(3))))
+        Dim Satirlar = Sorgula("SELECT STKHARREFNO, STKHARSTKKOD, STKHARMIKTAR, STKHARGCFLAG, STKHARANADEPO FROM STKHAR WHERE STKHARREFNO > 4 ORDER BY STKHARREFNO, STKHARSIRANO")
+        Esit("8 S001 40.25 2 D01,9 S002 12.5 1 D01,9 S005 3 1 D01", String.Join(",", Satirlar.AsEnumerable.Select(Function(r) String.Format(Inv, "{0} {1} {2:0.##} {3} {4}", r.ItemArray))))
         Dim Bakiyeler = Sorgula("SELECT STKKOD, STKBAKIYE FROM STKKART ORDER BY STKKOD")
-        Esit("S001 0,S002 0,S003 0,S004 25,S005 0", String.Join(",", Bakiyeler.AsEnumerable.Select(Function(r) r(0) & " " & CInt(r(1)))))
+        Esit("S001 0,S002 0,S003 0,S004 25,S005 0", String.Join(",", Bakiyeler.AsEnumerable.Select(Function(r) String.Format(Inv, "{0} {1:0.##}", r.ItemArray))))
         Esit(10, CInt(Sorgula("SELECT HARREFDEGER FROM HARREFNO WHERE HARREFMODUL=1 AND HARREFKONU=1").Rows(0)(0)))
         Esit(1, Sorgula("SELECT * FROM LOCKTABLE WHERE LOCKMODUL=1").Rows.Count)
         Dogru(Not F.TabPageListe.PageVisible And F.BtnBaslat.Visibility = DevExpress.XtraBars.BarItemVisibility.Never)
+        ' Without a counter row the next slip follows the highest slip number.
+        Sorgula("DELETE FROM HARREFNO")
+        F.BtnListele.PerformClick()
+        F.GridView1.SelectRow(0)
+        MesajlariYanitla(True, True)
+        F.BtnBaslat.PerformClick()
+        Esit(10, CInt(Sorgula("SELECT MAX(STKFISREFNO) FROM STKFIS").Rows(0)(0)))
+        Esit(11, CInt(Sorgula("SELECT HARREFDEGER FROM HARREFNO").Rows(0)(0)))
     End Sub
 
     Public Sub B7_KriterTemizle_VeKapat()

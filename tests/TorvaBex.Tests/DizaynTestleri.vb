@@ -23,6 +23,13 @@ Public Class DizaynTestleri
         Esit("Kutu", F.GridView2.GetRowCellValue(0, "DOSYAADI"))
         F.cmbModul.SelectedIndex = 1
         Esit(0, F.GridView2.DataRowCount, "Stok dizaynı yok")
+        ' A file that can't be written gives its error, not "saved".
+        IO.File.Delete(IO.Path.Combine(Klasor, "query_list.xml"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Klasor, "query_list.xml"))
+        MesajiYanitla()
+        F.BtnKaydet.PerformClick()
+        IO.Directory.Delete(IO.Path.Combine(Klasor, "query_list.xml"))
+        Dogru(Mesaj.Contains("query_list.xml"), Mesaj)
     End Sub
 
     Public Sub D2_YeniDizayn_KaydetVeAdinaGoreDegistir()
@@ -63,6 +70,18 @@ Public Class DizaynTestleri
         F.cmbModul.SelectedIndex = 1
         Esit(1, F.GridView2.DataRowCount)
         Esit("stok2.repx", F.GridView2.GetRowCellValue(0, "ETIKETADI"))
+        IO.File.Delete(IO.Path.Combine(Klasor, "Stokdesigns.xml"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Klasor, "Stokdesigns.xml"))
+        Yanitla(Of FrmDizaynTanim)(Sub(D)
+                                      D.txtdizaynadi.Text = "Yeni"
+                                      D.txtetiketname.Text = "stok1.repx"
+                                      MesajiYanitla()
+                                      D.SimpleButton2.PerformClick()
+                                      D.Close()
+                                  End Sub)
+        F.BtnYeni.PerformClick()
+        IO.Directory.Delete(IO.Path.Combine(Klasor, "Stokdesigns.xml"))
+        Dogru(Mesaj.Contains("Stokdesigns.xml"), Mesaj)
     End Sub
 
     Public Sub D3_EtiketDosyasi_SecilenDosyaninAdiKalir()
@@ -105,12 +124,17 @@ Public Class DizaynTestleri
                                       D.txtmodul.Text = "Kullanıcı Tanımlı"
                                       D.txtetiketname.Text = ""
                                       Tasarla(D)
+                                      D.txtmodul.Text = "Stok"
+                                      D.txtsorgu.Text = "SELECT * FROM YOK"
+                                      MesajiYanitla()
+                                      D.SimpleButton1.PerformClick()
                                       D.Close()
                                   End Sub)
         F.BtnYeni.PerformClick()
         Esit("STKKOD,STKCINSI", Alanlar(0))
         Esit("STKKOD", IO.File.ReadAllText(IO.Path.Combine(Klasor, "kutu.repx")).Trim)
         Dogru(Alanlar(1).StartsWith("Açıklama 01,Açıklama 02") And Alanlar(1).EndsWith("Açıklama 10"), Alanlar(1))
+        Dogru(Mesaj.Contains("YOK"), Mesaj)
         Esit("Açıklama 01", IO.File.ReadAllText(IO.Path.Combine(Klasor, "etiket.repx")).Trim)
     End Sub
 
@@ -121,7 +145,7 @@ Public Class DizaynTestleri
         For Each Kolon In {"modul", "DURUM", "VARSAYILAN", "DOSYAADI", "ETIKETADI"}
             Tasarimlar.Columns.Add(Kolon)
         Next
-        Tasarimlar.Rows.Add("Fatura", True, False, "Eksik", "yok.repx")
+        Tasarimlar.Rows.Add("Fatura", "", False, "Eksik", "yok.repx")
         Tasarimlar.Rows.Add("Fatura", True, True, "Etiket", "fatura.repx")
         Call New islemler().xmlyaz2(Tasarimlar, "Faturadesigns")
         Dim F As New FrmDizaynList("Fatura")
@@ -150,5 +174,21 @@ Public Class DizaynTestleri
         Esit(1, Yeniler().Count, "0 adetli satır basılmaz")
         Dim Pdf = IO.File.ReadAllText(Yeniler()(0), Text.Encoding.ASCII)
         Esit(2, Text.RegularExpressions.Regex.Matches(Pdf, "/Type\s*/Page[^s]").Count, "iki kopya")
+        ' Kullanıcı Tanımlı: each pending row prints its own label, ETIKETMIK times.
+        Tasarimlar.Rows.Clear()
+        Tasarimlar.Rows.Add("Kullanıcı Tanımlı", True, True, "Serbest", "fatura.repx")
+        Call New islemler().xmlyaz2(Tasarimlar, "Kullanıcı Tanımlıdesigns")
+        Dim K As New FrmDizaynList("Kullanıcı Tanımlı")
+        K.dt.Columns.Add("Açıklama 01")
+        K.dt.Columns.Add("ETIKETMIK")
+        K.dt.Rows.Add("Birinci", 1)
+        K.dt.Rows.Add("İkinci", 1)
+        Ac(K)
+        K.ComboBoxEdit1.SelectedItem = "PDF"
+        Onceki = IO.Directory.GetFiles(PdfKlasoru)
+        K.GridView1.HucreDugmesiTikla(0, K.GridColumn3)
+        Bekle(Function() Yeniler().Count >= 2, 60)
+        Threading.Thread.Sleep(3000)
+        Esit("1,1", String.Join(",", Yeniler().Select(Function(d) Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(d, Text.Encoding.ASCII), "/Type\s*/Page[^s]").Count)), "satır başına bir etiket")
     End Sub
 End Class

@@ -19,28 +19,35 @@ Public Class FaturaTestleri
         Esit("Bereket Market", F.txtCarUnvan2.Text)
     End Sub
 
+    ''' <summary>Runs with day-first dates on the screen (en-GB); the server reads month-first.</summary>
     Public Sub F3_Listele_TarihVeNumaraAraliklari()
-        Dim F = Ac(New FrmFaturaMenu)
-        F.txtCarUnvan1.Text = "A"
-        F.txtCarUnvan2.Text = "Z"
-        F.txtFatCarKod1.Text = "C001"
-        F.txtFatCarKod2.Text = "C005"
-        F.CheckEdit1.Checked = False
-        F.txtFatTar1.EditValue = New Date(2026, 2, 1)
-        F.txtFatTar2.EditValue = Nothing
-        F.BtnListele.PerformClick()
-        Esit("F0003,F0004,F0005,F0006", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
-        Dogru(F.TabPageList.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
-        F.txtFatTar1.EditValue = Nothing
-        F.txtFatTar2.EditValue = New Date(2026, 2, 14)
-        F.BtnListele.PerformClick()
-        Esit("F0001,F0002,F0003", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"), "gün başına kadar")
-        F.txtFatTar2.EditValue = Nothing
-        F.CheckEdit1.Checked = True
-        F.txtFatNo1.Text = "F0002"
-        F.txtFatNo2.Text = "F0003"
-        F.BtnListele.PerformClick()
-        Esit("F0002,F0003", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
+        Dim Kultur = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim F = Ac(New FrmFaturaMenu)
+            F.txtCarUnvan1.Text = "A"
+            F.txtCarUnvan2.Text = "Z"
+            F.txtFatCarKod1.Text = "C001"
+            F.txtFatCarKod2.Text = "C005"
+            F.CheckEdit1.Checked = False
+            F.txtFatTar1.EditValue = New Date(2026, 2, 1)
+            F.txtFatTar2.EditValue = Nothing
+            F.BtnListele.PerformClick()
+            Esit("F0003,F0004,F0005,F0006", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
+            Dogru(F.TabPageList.PageVisible And F.BtnDisaVer.Enabled And F.BtnYazdir.Enabled)
+            F.txtFatTar1.EditValue = Nothing
+            F.txtFatTar2.EditValue = New Date(2026, 2, 14)
+            F.BtnListele.PerformClick()
+            Esit("F0001,F0002,F0003,F0004", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"), "bitiş günü bütünüyle")
+            F.txtFatTar2.EditValue = Nothing
+            F.CheckEdit1.Checked = True
+            F.txtFatNo1.Text = "F0002"
+            F.txtFatNo2.Text = "F0003"
+            F.BtnListele.PerformClick()
+            Esit("F0002,F0003", Degerler(F.GridViewFaturaEtiket, "FATFISEVRAKNO1"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Kultur
+        End Try
     End Sub
 
     Public Sub F4_KriterTemizle_TarihleriBugüneAlir()

@@ -39,13 +39,14 @@ Public Class UretimTestleri
             K.Text = "Z"
         Next
         F.txtOzKod5.Text = "P1"
-        F.txtUrtTar2.EditValue = New Date(2026, 2, 20, 18, 0, 0)
+        F.txtOzKod52.Text = "P2"
+        F.txtUrtTar2.EditValue = New Date(2026, 2, 20, 10, 0, 0)
         F.BtnListele.PerformClick()
-        Esit("REC001", Hucreler(G, "URTRECKOD"), "14:30 kaydı gün sınırının dışında")
-        F.txtUrtTar2.EditValue = New Date(2026, 2, 21)
+        Esit("REC001,REC002,REC003", Hucreler(G, "URTRECKOD"), "Özel Kod 5 aralığı; 14:30 kaydı bitiş gününün içinde")
+        F.txtUrtTar2.EditValue = New Date(2026, 2, 19)
         F.BtnListele.PerformClick()
-        Esit("REC001,REC003", Hucreler(G, "URTRECKOD"))
-        Esit("HAT1,HAT2", Hucreler(G, "URTRECOZKOD1"))
+        Esit("REC001,REC002", Hucreler(G, "URTRECKOD"))
+        Esit("HAT1,HAT1", Hucreler(G, "URTRECOZKOD1"))
     End Sub
 
     Public Sub U2_CtrlArti_CiftleriKopyalar()
