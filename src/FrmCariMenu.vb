@@ -18,7 +18,7 @@ Partial Public Class FrmCariMenu
         BaslikGetir()
     End Sub
 
-    Private Sub txtcarkod_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtCarKod1.ButtonClick
+    Private Sub txtCarKod1_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtCarKod1.ButtonClick
         Try
 
             Dim Frm As New ObredexCariForms.FrmListCarKart(True)
@@ -352,7 +352,7 @@ Partial Public Class FrmCariMenu
         End Try
     End Sub
 
-    Private Sub txtCarOzKod5_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtCarOzKod1.ButtonClick, txtCarOzKod2.ButtonClick, txtCarOzKod3.ButtonClick, txtCarOzKod4.ButtonClick, txtCarOzKod5.ButtonClick, txtCarOzKod12.ButtonClick, txtCarOzKod22.ButtonClick, txtCarOzKod32.ButtonClick, txtCarOzKod42.ButtonClick, txtCarOzKod52.ButtonClick
+    Private Sub txtCarOzKod_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtCarOzKod1.ButtonClick, txtCarOzKod2.ButtonClick, txtCarOzKod3.ButtonClick, txtCarOzKod4.ButtonClick, txtCarOzKod5.ButtonClick, txtCarOzKod12.ButtonClick, txtCarOzKod22.ButtonClick, txtCarOzKod32.ButtonClick, txtCarOzKod42.ButtonClick, txtCarOzKod52.ButtonClick
         Try
             ' Tag holds the special-code number, "1" to "5". The first and second criterion
             ' editors for the same code share a Tag, so both open the same list. The string

@@ -26,7 +26,7 @@ Public Class FrmDizaynList
     Dim isl As New islemler
     Public Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
     Public Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
-    Private Sub frm_dizayn_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmDizaynList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             isl.xmloku(modul & "designs", Me.GridControl1)
             isl.xmloku("query_list", Me.GridControl2)
@@ -46,7 +46,7 @@ Public Class FrmDizaynList
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub RepositoryItemButtonEdit1_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles BtnYazdir.ButtonClick
+    Private Sub BtnYazdir_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles BtnYazdir.ButtonClick
         Try
             ' This lets the layout loaded below deserialize a DataTable.
             DevExpress.Utils.DeserializationSettings.RegisterTrustedClass(GetType(System.Data.DataTable))

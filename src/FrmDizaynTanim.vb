@@ -92,7 +92,7 @@ Public Class FrmDizaynTanim
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub frm_dizayn_ekle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmDizaynTanim_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

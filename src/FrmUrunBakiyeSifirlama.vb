@@ -43,7 +43,7 @@ Public Class FrmUrunBakiyeSifirlama
         colSTKOZKOD4.Caption = Result.Saha4
         colSTKOZKOD5.Caption = Result.Saha5
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmUrunBakiyeSifirlama_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             BaslikGetir()
             ' Restores and saves the grid layout for the current user, keyed by this form's name.
@@ -111,7 +111,7 @@ Public Class FrmUrunBakiyeSifirlama
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub ButtonEdit7_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOzKod52.ButtonClick, txtOzKod4.ButtonClick, txtOzKod42.ButtonClick, txtOzKod32.ButtonClick, txtOzKod3.ButtonClick, txtOzKod22.ButtonClick, txtOzKod2.ButtonClick, txtOzKod12.ButtonClick, txtOzKod1.ButtonClick, txtOzKod5.ButtonClick
+    Private Sub txtOzKod_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOzKod52.ButtonClick, txtOzKod4.ButtonClick, txtOzKod42.ButtonClick, txtOzKod32.ButtonClick, txtOzKod3.ButtonClick, txtOzKod22.ButtonClick, txtOzKod2.ButtonClick, txtOzKod12.ButtonClick, txtOzKod1.ButtonClick, txtOzKod5.ButtonClick
         Try
             Dim say As Integer
             ' The Tag of each custom-code box holds its number, 1 to 5, which selects the list to
@@ -151,7 +151,7 @@ Public Class FrmUrunBakiyeSifirlama
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnKapat.ItemClick
+    Private Sub BtnKapat_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnKapat.ItemClick
         Try
             Me.Close()
         Catch ex As Exception
@@ -187,7 +187,7 @@ Public Class FrmUrunBakiyeSifirlama
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnListele.ItemClick
+    Private Sub BtnListele_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnListele.ItemClick
         Try
             ' The list tab and the action buttons are shown before the query runs, so they stay
             ' visible even if the query fails.
@@ -485,7 +485,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTumSec.ItemClick
+    Private Sub btnTumSec_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTumSec.ItemClick
         Try
             GridView1.SelectAll()
         Catch ex As Exception
@@ -493,7 +493,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
         End Try
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTumKaldir.ItemClick
+    Private Sub btnTumKaldir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTumKaldir.ItemClick
         Try
             ' Unselects each shown row by handle.
             For i = 0 To GridView1.DataRowCount - 1 Step 1
