@@ -131,7 +131,7 @@ Partial Public Class FrmCariMenu
                 TabPageListe.PageVisible = True
                 XtraTabControl1.SelectedTabPage = TabPageListe
                 'Dataset Dolduralacak 
-                If Baglan.State = 1 Then Baglan.Close()
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 Baglan.Open()
 
                 Dim Cmd As New SqlClient.SqlCommand
@@ -245,7 +245,7 @@ Partial Public Class FrmCariMenu
                 ' before exporting.
                 ObjTable.Columns.Add("ETIKETMIK", GetType(Integer))
                 GridControlCarKart.DataSource = ObjTable
-                If Baglan.State = 1 Then Baglan.Close()
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 ' This runs after binding because SetRowCellValue writes through the view's row
                 ' handles. An empty result sets nothing. Every row starts with the spin-edit
                 ' count, which is 0 by default.
@@ -254,7 +254,7 @@ Partial Public Class FrmCariMenu
                 Next
 
                 'Çıktı alanı aktif edilecek
-                If Baglan.State = 1 Then Baglan.Close()
+                If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 GridControlCarKart.DataSource = ObjTable
 
                 ' Export and print are enabled only after a successful listing; yeni disables them
@@ -285,7 +285,7 @@ Partial Public Class FrmCariMenu
             ' This is the same exact lookup as for the first code, filling the second title.
             If e.KeyCode = Keys.Enter Then
                 Try
-                    If Baglan.State = 1 Then Baglan.Close()
+                    If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Baglan.Open()
                     Dim Cmd As New SqlCommand
 
@@ -327,7 +327,7 @@ Partial Public Class FrmCariMenu
             ' from CARKART; otherwise both fields stay as typed.
             If e.KeyCode = Keys.Enter Then
                 Try
-                    If Baglan.State = 1 Then Baglan.Close()
+                    If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Baglan.Open()
                     Dim Cmd As New SqlCommand
 
