@@ -47,8 +47,8 @@ Public Class FrmUrunBakiyeSifirlama
         Try
             BaslikGetir()
             ' Restores and saves the grid layout for the current user, keyed by this form's name.
-            Dim Temp = New Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
-            Temp.EventObject(Me.GridView1, Me.Name)
+            Dim Duzen As New Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
+            Duzen.EventObject(Me.GridView1, Me.Name)
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -275,30 +275,20 @@ and STKBAKIYE<>0"
             Dim _DtArti As New DataTable
             ' The balance is kept as text here and read back into a Decimal when the slips are
             ' written. Both steps use the current culture.
-            Dim STKKOD As New DataColumn("STKKOD", GetType(String))
-            Dim STKCINSI As New DataColumn("STKCINSI", GetType(String))
-            Dim STKBIRIM As New DataColumn("STKBIRIM", GetType(String))
-            Dim STKBAKIYE As New DataColumn("STKBAKIYE", GetType(String))
-
-            Dim STKKOD2 As New DataColumn("STKKOD", GetType(String))
-            Dim STKCINSI2 As New DataColumn("STKCINSI", GetType(String))
-            Dim STKBIRIM2 As New DataColumn("STKBIRIM", GetType(String))
-            Dim STKBAKIYE2 As New DataColumn("STKBAKIYE", GetType(String))
-
-            _DtEksi.Columns.Add(STKKOD)
-            _DtEksi.Columns.Add(STKCINSI)
-            _DtEksi.Columns.Add(STKBIRIM)
-            _DtEksi.Columns.Add(STKBAKIYE)
+            _DtEksi.Columns.Add("STKKOD", GetType(String))
+            _DtEksi.Columns.Add("STKCINSI", GetType(String))
+            _DtEksi.Columns.Add("STKBIRIM", GetType(String))
+            _DtEksi.Columns.Add("STKBAKIYE", GetType(String))
 
 
-            _DtArti.Columns.Add(STKKOD2)
-            _DtArti.Columns.Add(STKCINSI2)
-            _DtArti.Columns.Add(STKBIRIM2)
-            _DtArti.Columns.Add(STKBAKIYE2)
+            _DtArti.Columns.Add("STKKOD", GetType(String))
+            _DtArti.Columns.Add("STKCINSI", GetType(String))
+            _DtArti.Columns.Add("STKBIRIM", GetType(String))
+            _DtArti.Columns.Add("STKBAKIYE", GetType(String))
 
             ' Handles 0 to DataRowCount-1 cover only the rows the view currently shows, so rows
             ' hidden by a grid filter are never posted.
-            For i = 0 To GridView1.DataRowCount - 1 Step 1
+            For i = 0 To GridView1.DataRowCount - 1
                 Dim Row As DataRow = GridView1.GetDataRow(i)
                 If GridView1.IsRowSelected(i) = True Then
                     Dim Miktar As Decimal
@@ -333,11 +323,11 @@ and STKBAKIYE<>0"
             Try
                 Dim No As Integer = 0
 
-                SQL.CommandText = "SELECT * FROM LOCKTABLE WHERE LOCKMODUL='" & 1 & "'"
+                SQL.CommandText = "SELECT * FROM LOCKTABLE WHERE LOCKMODUL='1'"
                 SQL.ExecuteNonQuery()
                 ' The deleted lock row stays locked until commit or rollback, so another session
                 ' running the same sequence waits here.
-                SQL.CommandText = "DELETE FROM LOCKTABLE WHERE LOCKMODUL='" & 1 & "'"
+                SQL.CommandText = "DELETE FROM LOCKTABLE WHERE LOCKMODUL='1'"
                 SQL.ExecuteNonQuery()
                 ' The next number is the larger of the stored counter and the highest slip number
                 ' plus one. For example, a counter of 40 with a highest slip of 52 gives 53. With
@@ -349,7 +339,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
 
                 ' The counter row is removed here and written back with the next free number just
                 ' before commit.
-                SQL.CommandText = "DELETE FROM HARREFNO WHERE HARREFMODUL='" & 1 & "' AND HARREFKONU=1"
+                SQL.CommandText = "DELETE FROM HARREFNO WHERE HARREFMODUL='1' AND HARREFKONU=1"
                 SQL.ExecuteNonQuery()
 
                 Dim StkFisTipiEksi As Integer = 6
@@ -367,7 +357,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                     SQL.Parameters.AddWithValue("@ANADEPO", ANADEPO)
                     SQL.CommandText = "INSERT INTO STKFIS(STKFISTIPI,STKFISREFNO,STKFISGCFLAG,STKFISKAYNAK," & vbNewLine &
                                     "STKFISKAYONC,STKFISDEPO,STKFISANADEPO,STKFISEVRAKNO1,STKFISSEVNO)" & vbNewLine &
-                                    "VALUES('" & StkFisTipiArti & "','" & No & "','" & StkFisGcFlag & "',1,1,0,@ANADEPO,'" & No.ToString & "',5)"
+                                    "VALUES('" & StkFisTipiArti & "','" & No & "','" & StkFisGcFlag & "',1,1,0,@ANADEPO,'" & No & "',5)"
                     SQL.ExecuteNonQuery()
 
                     For w = 0 To _DtArti.Rows.Count - 1
@@ -385,7 +375,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                         SQL.CommandText = "INSERT INTO STKHAR(STKHARREFNO,STKHARTIPI,STKHARGCFLAG," & vbNewLine &
                                        "STKHARANADEPO,STKHARKAYNAK,STKHARKAYONC,STKHARSTKKOD,STKHARSTKCINS,STKHARSTKBRM,STKHARMIKTAR,STKHARSIRANO)" & vbNewLine &
                                        "VALUES('" & No & "','" & StkFisTipiArti & "','" & StkFisGcFlag & "'," & vbNewLine &
-                                       "@ANADEPO,'" & 1 & "',1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
+                                       "@ANADEPO,'1',1,@STKKOD,@STKCINS,@STKBRM," & vbNewLine &
                                        "@MIKTAR,'" & (w + 1) & "')"
                         SQL.ExecuteNonQuery()
                         SQL.Parameters.Clear()
@@ -393,10 +383,9 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
 
                     ' Each posted slip uses up one number.
                     No = No + 1
-                    ' 1.ToString.Trim is "1", and subtracting it from No gives the number just
-                    ' used. NoArti collects the numbers of the posted slips, for example "53" or
-                    ' "53,54".
-                    NoArti = (No - 1.ToString.Trim)
+                    ' No - 1 is the number just used. NoArti collects the numbers of the posted
+                    ' slips, for example "53" or "53,54".
+                    NoArti = (No - 1).ToString
 
 
                 End If
@@ -407,7 +396,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                     SQL.CommandText = "INSERT INTO STKFIS(STKFISTIPI,STKFISREFNO,STKFISGCFLAG,STKFISKAYNAK," & vbNewLine &
                                     "STKFISKAYONC,STKFISDEPO,STKFISANADEPO,STKFISEVRAKNO1,STKFISSEVNO)" & vbNewLine &
                                     "VALUES('" & StkFisTipiEksi & "','" & No & "','" & StkFisGcFlag & "',1,1,0," & vbNewLine &
-                                    "@ANADEPO,'" & No.ToString & "',5)"
+                                    "@ANADEPO,'" & No & "',5)"
                     SQL.ExecuteNonQuery()
 
                     For w = 0 To _DtEksi.Rows.Count - 1
@@ -436,7 +425,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                     ' If both slips were posted, they take 53 and 54, and 55 is stored as the next
                     ' counter value.
                     No = No + 1
-                    NoArti = If(NoArti = "", (No - 1.ToString.Trim), NoArti & "," & (No - 1.ToString.Trim))
+                    NoArti = If(NoArti = "", (No - 1).ToString, NoArti & "," & (No - 1))
 
                 End If
 
@@ -448,7 +437,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
                 DaStk.Fill(DtStk)
                 Dim MizanStk As New Data.Eta.Mizan(SQL)
 
-                For i = 0 To DtStk.Rows.Count - 1 Step 1
+                For i = 0 To DtStk.Rows.Count - 1
                     Dim Kod As String = DtStk.Rows(i).Item(0)
                     MizanStk.Stok(Kod)
                 Next
@@ -496,7 +485,7 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
     Private Sub btnTumKaldir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTumKaldir.ItemClick
         Try
             ' Unselects each shown row by handle.
-            For i = 0 To GridView1.DataRowCount - 1 Step 1
+            For i = 0 To GridView1.DataRowCount - 1
                 GridView1.UnselectRow(i)
             Next
         Catch ex As Exception
