@@ -133,10 +133,10 @@ AND URTHARSIRANO=@KOD2"
                             AddHandler rprt.PrintingSystem.StartPrint, AddressOf ReportOnStartPrint
                             ' A row with a count of zero or less prints nothing. A non-numeric
                             ' count throws, and the catch below skips all remaining rows.
-                            If CInt(dt.Rows(i)("ETIKETMIK").ToString.Trim) > 0 Then
+                            If EtiketMik > 0 Then
                                 ' Set copies before Print, because ReportOnStartPrint reads it
                                 ' when printing starts.
-                                copies = CInt(dt.Rows(i)("ETIKETMIK").ToString.Trim)
+                                copies = EtiketMik
                                 prt.PrinterSettings.PrinterName = Me.ComboBoxEdit1.SelectedItem.ToString.Trim
                                 prt.PrinterSettings.Copies = copies
                                 prt.Report.Print()

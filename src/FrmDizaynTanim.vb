@@ -87,7 +87,7 @@ Public Class FrmDizaynTanim
             If filepath.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Only the file name is kept and is always resolved against DizaynPath, so a file
                 ' from another folder fails the existence check on save.
-                txtetiketname.Text = (filepath.SafeFileName.ToString.Trim)
+                txtetiketname.Text = filepath.SafeFileName.Trim
             End If
         Catch ex As Exception
         End Try
