@@ -113,14 +113,14 @@ Public Class FrmUrunBakiyeSifirlama
     End Sub
     Private Sub txtOzKod_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOzKod52.ButtonClick, txtOzKod4.ButtonClick, txtOzKod42.ButtonClick, txtOzKod32.ButtonClick, txtOzKod3.ButtonClick, txtOzKod22.ButtonClick, txtOzKod2.ButtonClick, txtOzKod12.ButtonClick, txtOzKod1.ButtonClick, txtOzKod5.ButtonClick
         Try
-            Dim say As Integer
+            Dim OzelKod As Integer
             ' The Tag of each custom-code box holds its number, 1 to 5, which selects the list to
-            ' open. A missing Tag would throw inside CInt.
-            say = CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag)
-            Dim fis As New FrmListOzkod(say, Moduller.Stok)
-            If fis.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' open. A box without a Tag gives 0 in CInt.
+            OzelKod = CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag)
+            Dim FormTanim As New FrmListOzkod(OzelKod, Moduller.Stok)
+            If FormTanim.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Only the first picked entry is used.
-                CType(sender, DevExpress.XtraEditors.ButtonEdit).Text = fis.Result(0).OzKod
+                CType(sender, DevExpress.XtraEditors.ButtonEdit).Text = FormTanim.Result(0).OzKod
             End If
 
         Catch ex As Exception
@@ -495,10 +495,10 @@ WHERE HARREFMODUL=1 AND HARREFKONU=1)A)"
 
     Private Sub txtDepoKod_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtDepoKod.ButtonClick
         Try
-            Dim Fis As New FrmListDepo(True)
-            If Fis.ShowDialog = DialogResult.OK Then
+            Dim DepoListe As New FrmListDepo(True)
+            If DepoListe.ShowDialog = DialogResult.OK Then
                 ' Only the first picked warehouse is used.
-                txtDepoKod.Text = Fis.Result(0).DepKod.ToString.Trim
+                txtDepoKod.Text = DepoListe.Result(0).DepKod.ToString.Trim
             End If
 
         Catch ex As Exception
